@@ -1,0 +1,71 @@
+Namespace CALDATOR
+Partial Class frmProfileDesigner
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnStampDate As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents PM_VEKTOR_INDEXComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBoxPMVEKTOR As System.Windows.Forms.CheckBox
+    Friend WithEvents txtBezeichner As System.Windows.Forms.TextBox
+    Friend WithEvents btnopen_SQLAdmin As System.Windows.Forms.Button
+    Friend WithEvents btnRefreshProfiles As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TBPM_PROFILE_FILESBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TBPM_PROFILE_FILESTableAdapter As CALDATOR.BrilaZoTableAdapters.TBPM_PROFILE_FILESTableAdapter
+    Friend WithEvents btnConnections As System.Windows.Forms.Button
+    Friend WithEvents cmbLOGIndex As System.Windows.Forms.ComboBox
+    Friend WithEvents VEKTOR_DELIMITERTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn22 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn24 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ToolStripButton12 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents lblSaveFinalIndex As System.Windows.Forms.Label
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents TabControlUser As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents CHANGED_WHENTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents CHANGED_WHOTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents ADDED_WHENTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents ADDED_WHOTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents ADMINCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents EMAILTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents USERNAMETextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NAMETextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents PRENAMETextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GUIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents lblSaveUser As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn2 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RIGHT_FILE_DELETECheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colNAME As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTITLE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents TabControlFinalIndices As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents cmbConnection As System.Windows.Forms.ComboBox
+    Friend WithEvents TBPM_CONNECTIONBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TBPM_CONNECTIONTableAdapter As CALDATOR.BrilaZoTableAdapters.TBPM_CONNECTIONTableAdapter
+    Friend WithEvents SQL_COMMANDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents btnSaveSQLCommand As System.Windows.Forms.Button
+End Class
+End Namespace

@@ -1,0 +1,6 @@
+namespace CALDATOR
+{
+    public partial class frmProfileDesigner
+    {
+    }
+}
