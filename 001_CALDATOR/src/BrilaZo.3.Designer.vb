@@ -481,7 +481,7 @@ Partial Public Class BrilaZo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddVWPM_PROFILE_USERRow(ByVal row As VWPM_PROFILE_USERRow)
+        Public Overloads Sub AddVWPM_PROFILE_USERRow(ByVal row As VWPM_PROFILE_USERRow)
             Me.Rows.Add(row)
         End Sub
         
