@@ -39,7 +39,7 @@ Public Class ClassPMWindream
     Const WMObjectVariableValueTypeDefaultValue = &H4000
 
 
-    Dim oController As New BrabeVik.WMOSearchController
+    Dim oController As BrabeVik.WMOSearchController = CreateObject("WMOSrch.WMOSearchController")
 
 
     ''' <summary>
@@ -120,7 +120,7 @@ Public Class ClassPMWindream
                     Dim count As Integer = 0
                     ' This only logs; the empty value is still skipped per index by IsNotEmpty
                     ' further down.
-                    If aValues.Length = 1 And aValues(0) = "" Then
+                    If aValues.Length = 1 And CStr(aValues(0)) = "" Then
                         If LogErrorsOnly = False Then ClassLogger.Add(" >> Indexwert ist leer/Nothing - Keine Indexierung", False)
                     End If
                     Dim Indexname As String
@@ -409,7 +409,7 @@ Public Class ClassPMWindream
             End If
         Catch ex As Exception
             ClassLogger.Add("ClassSearchResult.RunIndexing - " & ex.Message, True)
-            frmValidator.idxerr_message = "Unvorhergesehener Fehler in Indexing: " & ex.Message & vbNewLine & "vType: " & vType.ToString
+            frmValidator.idxerr_message = "Unvorhergesehener Fehler in Indexing: " & ex.Message & vbNewLine & "vType: " & Convert.ToString(vType)
             ' Also records the failure under CURRENT_ProfilGUID with the Windows user name.
             allgFunk.Insert_LogEntry(CURRENT_ProfilGUID, "Unvorhergesehener Fehler beim Indexieren der Datei: " & oDocument.aName & " - ERROR: " & ex.Message, Environment.UserName)
             oDocument.Save()

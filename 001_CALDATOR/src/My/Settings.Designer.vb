@@ -2,7 +2,7 @@ Option Strict On
 Option Explicit On
 
 
-Namespace My
+Namespace BrilaZoTableAdapters.My
     
     <Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "10.0.0.0"),  _
@@ -56,7 +56,7 @@ Namespace My
     End Class
 End Namespace
 
-Namespace My
+Namespace BrilaZoTableAdapters.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -64,9 +64,9 @@ Namespace My
     Friend Module MySettingsProperty
         
         <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
-        Friend ReadOnly Property Settings() As Global.CALDATOR.My.MySettings
+        Friend ReadOnly Property Settings() As Global.CALDATOR.BrilaZoTableAdapters.My.MySettings
             Get
-                Return Global.CALDATOR.My.MySettings.Default
+                Return Global.CALDATOR.BrilaZoTableAdapters.My.MySettings.Default
             End Get
         End Property
     End Module
