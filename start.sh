@@ -14,7 +14,7 @@ trap standins_stop EXIT
 if [ "${FIRST_START:-0}" != 1 ]; then
   cfg="$XDG_CONFIG_HOME/App/CALDATOR/1.0.0"; mkdir -p "$cfg"; i=0
   { echo '<?xml version="1.0" standalone="yes"?>'; echo '<DocumentElement>'
-    for kv in "MyConnectionString=Data Source=127.0.0.1,1433;Initial Catalog=CALDATOR;User ID=sa;Password=caldator;Persist Security Info=True" \
+    for kv in "MyConnectionString=Data Source=127.0.0.1,$SQL_PORT;Initial Catalog=CALDATOR;User ID=sa;Password=caldator;Persist Security Info=True" \
               LogErrorsOnly=True UniversalViewer= PDFXChangeViewer= SumatraViewer= PDFViewer_ZoomMode=3 vpdfviewer=internal \
               Viewer=docview "IDX_DMS_ERSTELLT=DMS erstellt" "IDX_DMS_ERSTELLT_ZEIT=DMS erstellt (Zeit)"; do
       echo "  <MyConfig><ID>$i</ID><ConfigName>${kv%%=*}</ConfigName><Value>${kv#*=}</Value></MyConfig>"; i=$((i+1))

@@ -1,6 +1,16 @@
 #!/usr/bin/env bash
-# The README's test command: builds every project that compiles so far and runs the tests,
-# starting the stand-ins they need and stopping them afterwards.
+# The README's test command: builds every project and runs the tests under Mono, with the stand-ins they need
+# (SQL Server stand-in with tests/App.Tests/TestData, the test DMS store, the SMTP sink; Xvfb when there is no
+# DISPLAY), and stops them afterwards. RUN names the folder for the run's data (default .run/test).
 set -euo pipefail
 cd "$(dirname "$0")"
+RUN=${RUN:-$PWD/.run/test}
 dotnet build CALDATOR.slnx -c Release -nologo -v q
+source ./stubs/run-env.sh
+standins_start "$RUN" tests/App.Tests/TestData/CALDATOR.sql tests/App.Tests/TestData/dms
+trap standins_stop EXIT
+test=(dotnet test tests/App.Tests/App.Tests.vbproj -c Release --no-build -nologo "$@")
+[ -n "${DISPLAY:-}" ] || test=(xvfb-run -a -s "-screen 0 1280x1024x24" "${test[@]}")
+rc=0; DOTNET_CLI_UI_LANGUAGE=en "${test[@]}" | tee "$RUN/test.log" || rc=$?
+sed -n 's/.*Failed: *\([0-9]*\), Passed: *\([0-9]*\).*/\2 passed, \1 failed/p' "$RUN/test.log" | tail -1
+exit $rc

@@ -1,17 +1,17 @@
 # Starts and stops the stand-ins for a run of the program or of its tests; sourced by start.sh and test.sh
-# from the repository's root. standins_start FOLDER [DATA.sql]: a fresh SQL Server stand-in database in FOLDER
-# (schema, then the data file with {{USER}} and {{DOCS}} filled in), a copy of the DMS demo store, an SMTP sink
+# from the repository's root. standins_start FOLDER [DATA.sql [STORE]]: a fresh SQL Server stand-in database in
+# FOLDER (schema, then the data file with {{USER}} and {{DOCS}} filled in), a copy of the DMS store (the demo's), an SMTP sink
 # on 127.0.0.1:25 (the support mail host the code names is pointed here by a hosts entry), and the settings
 # the program needs under Mono. standins_stop ends what standins_start began.
 standins_start() {
-  local run=$1 data=${2:-stubs/SqlServer/demo.sql} user=${USER:-$(id -un)} i
+  local run=$1 data=${2:-stubs/SqlServer/demo.sql} store=${3:-stubs/Windream/demo} user=${USER:-$(id -un)} i
   rm -rf "$run" && mkdir -p "$run"
-  cp -r stubs/Windream/demo "$run/dms"
-  export DMS_STORE="$run/dms" MONO_IOMAP=all LANG=de_DE.UTF-8
+  cp -r "$store" "$run/dms"
+  export DMS_STORE="$run/dms" MONO_IOMAP=all LANG=de_DE.UTF-8 SQL_PORT=${SQL_PORT:-1433}
   export XDG_CONFIG_HOME="$run/config" XDG_DATA_HOME="$run/data"
   grep -q 'mail\.nordwerk\.example' /etc/hosts 2>/dev/null || echo '127.0.0.1 mail.nordwerk.example' >> /etc/hosts
   sed -e "s|{{USER}}|$user|g; s|{{DOCS}}|$DMS_STORE/docs|g" "$data" > "$run/data.sql"
-  dotnet stubs/SqlServer/bin/Release/net10.0/SqlServerStandIn.dll --port 1433 --db "$run/CALDATOR.db" \
+  dotnet stubs/SqlServer/bin/Release/net10.0/SqlServerStandIn.dll --port "$SQL_PORT" --db "$run/CALDATOR.db" \
     --schema 001_CALDATOR/src/Schema/CALDATOR.sql --data "$run/data.sql" > "$run/sql.log" 2>&1 &
   STANDIN_PIDS="$!"
   python3 -m smtpd -n -c DebuggingServer 127.0.0.1:25 > "$run/smtp.log" 2>&1 &

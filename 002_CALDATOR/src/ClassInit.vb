@@ -189,7 +189,7 @@ Public Class ClassInit
 
         Catch ex As Exception
             ClassLogger.Add("Unexpected Error in InitUserLogin: " & ex.Message, True)
-            ERROR_STATE = "START INCOMPLETE"
+            If ERROR_STATE <> "NO USER" Then ERROR_STATE = "START INCOMPLETE"
         End Try
 
     End Sub
