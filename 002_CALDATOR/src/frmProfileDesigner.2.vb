@@ -21,7 +21,7 @@ Partial Public Class frmProfileDesigner
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler beim Laden der Profile in Auswahlliste:")
         End Try
     End Sub
-    Private Sub frmFormDesigner_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmFormDesigner_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' formloaded stays False until the Shown handler sets it, which holds back the
         ' selection-driven reloads of profile users and final indexes.
         formloaded = False
@@ -433,7 +433,7 @@ Partial Public Class frmProfileDesigner
         End If
     End Sub
 
-    Private Sub frmProfileDesigner_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmProfileDesigner_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         formloaded = True
     End Sub
 

@@ -25,10 +25,9 @@ Partial Public Class frmProfileDesigner
     ''' </summary>
     Dim _windreamPM As ClassPMWindream
     ''' <summary>
-    ''' Private and Nothing until assigned, like the field above. Check the order of assignment
-    ''' before using it from another handler.
+    ''' Private; created with the form, so every handler can send mail.
     ''' </summary>
-    Dim email As ClassEmail
+    Dim email As New ClassEmail
     ''' <summary>
     ''' This is the only Public member of this block, so other classes can read and set it. As an
     ''' Integer it starts at 0 and cannot hold a key outside the Int32 range.
