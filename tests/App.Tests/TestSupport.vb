@@ -65,13 +65,21 @@ Public NotInheritable Class MessageBoxes
     Public Answer As DialogResult = DialogResult.Yes
     Public ReadOnly Texts As New List(Of String)
     Public Forms As Action(Of Form)
-    Private ReadOnly timer As System.Threading.Timer
+    Private ReadOnly watcher As Thread
+    Private stopping As Boolean
 
     Public ReadOnly Errors As New List(Of Exception)
 
     Public Sub New()
         AddHandler Application.ThreadException, AddressOf Failed
-        timer = New System.Threading.Timer(AddressOf Look, Nothing, 200, 200)
+        ' its own thread, so that the thread pool stays free for the program's background workers
+        watcher = New Thread(Sub()
+                                 While Not stopping
+                                     Look(Nothing)
+                                     Thread.Sleep(200)
+                                 End While
+                             End Sub) With {.IsBackground = True}
+        watcher.Start()
     End Sub
 
     Private Sub Failed(sender As Object, e As Threading.ThreadExceptionEventArgs)
@@ -109,7 +117,8 @@ Public NotInheritable Class MessageBoxes
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        timer.Dispose()
+        stopping = True
+        watcher.Join()
         RemoveHandler Application.ThreadException, AddressOf Failed
         If Errors.Count > 0 Then Throw New InvalidOperationException("The program failed: " & Errors(0).Message, Errors(0))
     End Sub
