@@ -956,7 +956,7 @@ Partial Class frmProfileDesigner
         '
         'FINAL_PROFILECheckBox
         '
-        Me.FINAL_PROFILECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TBPM_PROFILEBindingSource, "FINAL_PROFILE", True))
+        Me.FINAL_PROFILECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TBPM_PROFILEBindingSource, "FINAL_PROFILE", True))
         Me.FINAL_PROFILECheckBox.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FINAL_PROFILECheckBox.Location = New System.Drawing.Point(15, 22)
         Me.FINAL_PROFILECheckBox.Name = "FINAL_PROFILECheckBox"
@@ -1125,7 +1125,7 @@ Partial Class frmProfileDesigner
         'ACTIVECheckBox
         '
         Me.ACTIVECheckBox.BackColor = System.Drawing.SystemColors.ControlLightLight
-        Me.ACTIVECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TBPM_PROFILEBindingSource, "ACTIVE", True))
+        Me.ACTIVECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TBPM_PROFILEBindingSource, "ACTIVE", True))
         Me.ACTIVECheckBox.Location = New System.Drawing.Point(987, 47)
         Me.ACTIVECheckBox.Name = "ACTIVECheckBox"
         Me.ACTIVECheckBox.Size = New System.Drawing.Size(65, 24)
@@ -1348,7 +1348,7 @@ Partial Class frmProfileDesigner
         '
         'SORT_BY_LATESTCheckBox
         '
-        Me.SORT_BY_LATESTCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TBPM_PROFILEBindingSource, "SORT_BY_LATEST", True))
+        Me.SORT_BY_LATESTCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TBPM_PROFILEBindingSource, "SORT_BY_LATEST", True))
         Me.SORT_BY_LATESTCheckBox.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SORT_BY_LATESTCheckBox.Location = New System.Drawing.Point(715, 31)
         Me.SORT_BY_LATESTCheckBox.Name = "SORT_BY_LATESTCheckBox"
@@ -2394,7 +2394,7 @@ Partial Class frmProfileDesigner
         '
         'RIGHT_FILE_DELETECheckBox
         '
-        Me.RIGHT_FILE_DELETECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TBPM_USERBindingSource, "RIGHT_FILE_DELETE", True))
+        Me.RIGHT_FILE_DELETECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TBPM_USERBindingSource, "RIGHT_FILE_DELETE", True))
         Me.RIGHT_FILE_DELETECheckBox.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RIGHT_FILE_DELETECheckBox.Location = New System.Drawing.Point(624, 66)
         Me.RIGHT_FILE_DELETECheckBox.Name = "RIGHT_FILE_DELETECheckBox"
@@ -2462,7 +2462,7 @@ Partial Class frmProfileDesigner
         '
         'ADMINCheckBox
         '
-        Me.ADMINCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TBPM_USERBindingSource, "ADMIN", True))
+        Me.ADMINCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TBPM_USERBindingSource, "ADMIN", True))
         Me.ADMINCheckBox.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ADMINCheckBox.Location = New System.Drawing.Point(520, 66)
         Me.ADMINCheckBox.Name = "ADMINCheckBox"
@@ -2729,7 +2729,7 @@ Partial Class frmProfileDesigner
         '
         'EMAIL_ACTIVECheckBox
         '
-        Me.EMAIL_ACTIVECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TBPM_KONFIGURATIONBindingSource, "EMAIL_ACTIVE", True))
+        Me.EMAIL_ACTIVECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TBPM_KONFIGURATIONBindingSource, "EMAIL_ACTIVE", True))
         Me.EMAIL_ACTIVECheckBox.Location = New System.Drawing.Point(463, 32)
         Me.EMAIL_ACTIVECheckBox.Name = "EMAIL_ACTIVECheckBox"
         Me.EMAIL_ACTIVECheckBox.Size = New System.Drawing.Size(162, 24)
