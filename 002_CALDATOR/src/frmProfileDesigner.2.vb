@@ -346,6 +346,7 @@ Partial Public Class frmProfileDesigner
                 lblSaveUser.Visible = False
             Else
                 Me.CHANGED_WHOTextBox1.Text = Environment.UserName
+                Me.CHANGED_WHOTextBox1.DataBindings("Text").WriteValue() ' Mono's EndEdit reads no bound field
                 ' The user name is written into the text box after the first EndEdit, so this
                 ' second EndEdit is needed to carry it into the row before Update.
                 TBPM_USERBindingSource.EndEdit()
@@ -424,6 +425,7 @@ Partial Public Class frmProfileDesigner
             tstrpinfo.Visible = False
         Else
             Me.GEAENDERTWERTextBox.Text = Environment.UserName
+            Me.GEAENDERTWERTextBox.DataBindings("Text").WriteValue() ' Mono's EndEdit reads no bound field
             ' The editor name was written into the text box after the first EndEdit, so this
             ' second EndEdit is needed to carry it into the row before Update.
             Me.TBPM_KONFIGURATIONBindingSource.EndEdit()

@@ -400,6 +400,11 @@ Partial Public Class frmProfileDesigner
         Me.Cursor = Cursors.Default
     End Sub
 
+    Private Sub TBPM_USERBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles TBPM_USERBindingSource.ListChanged
+        ' "Neu hinzufügen" edits the new user: Mono's AddNew leaves the position on the row before.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso TBPM_USERBindingSource(e.NewIndex).IsNew Then TBPM_USERBindingSource.Position = e.NewIndex
+    End Sub
+
     Private Sub ToolStripButton12_Click(sender As Object, e As EventArgs) Handles ToolStripButton12.Click
         Load_User()
     End Sub

@@ -2524,7 +2524,7 @@ Partial Class frmProfileDesigner
         Me.TBPM_USERBindingNavigator.BindingSource = Me.TBPM_USERBindingSource
         Me.TBPM_USERBindingNavigator.CountItem = Me.ToolStripLabel3
         Me.TBPM_USERBindingNavigator.CountItemFormat = "von {0}  Usern"
-        Me.TBPM_USERBindingNavigator.DeleteItem = Me.ToolStripButton6
+        Me.TBPM_USERBindingNavigator.DeleteItem = Nothing
         Me.TBPM_USERBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton7, Me.ToolStripButton8, Me.ToolStripSeparator5, Me.ToolStripTextBox2, Me.ToolStripLabel3, Me.ToolStripSeparator6, Me.ToolStripButton9, Me.ToolStripButton10, Me.ToolStripSeparator7, Me.ToolStripButton5, Me.ToolStripButton6, Me.ToolStripButton11, Me.tsbtnworkUser, ToolStripButton4, Me.ToolStripButton12})
         Me.TBPM_USERBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.TBPM_USERBindingNavigator.MoveFirstItem = Me.ToolStripButton7

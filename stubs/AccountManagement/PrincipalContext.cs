@@ -20,7 +20,8 @@ namespace System.DirectoryServices.AccountManagement
             string file = Environment.GetEnvironmentVariable(FileVariable);
             if (string.IsNullOrEmpty(file))
             {
-                file = Path.Combine(Path.GetDirectoryName(typeof(PrincipalContext).Assembly.Location), DefaultFileName);
+                // CodeBase: where the assembly was loaded from, also when a test host runs a shadow copy of it
+                file = Path.Combine(Path.GetDirectoryName(new Uri(typeof(PrincipalContext).Assembly.CodeBase).LocalPath), DefaultFileName);
             }
             if (!File.Exists(file))
             {
