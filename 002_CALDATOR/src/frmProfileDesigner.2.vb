@@ -341,6 +341,8 @@ Partial Public Class frmProfileDesigner
 
     Public Sub Save_User()
         Try
+            ' Mono's EndEdit reads no bound field (.NET's does), so the fields are written first
+            For Each b As Binding In Me.TBPM_USERBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             Me.TBPM_USERBindingSource.EndEdit()
             If Me.BrilaZo.TBPM_USER.GetChanges Is Nothing Then
                 lblSaveUser.Visible = False

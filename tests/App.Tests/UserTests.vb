@@ -11,13 +11,6 @@ Public Class UserTests
         Return form
     End Function
 
-    ''' <summary>Types into a field and leaves it, as a user does.</summary>
-    Private Shared Sub Type(form As frmProfileDesigner, box As TextBox, text As String)
-        form.ActiveControl = box
-        box.Text = text
-        form.ActiveControl = form.TBPM_USERDataGridView
-    End Sub
-
     Private Shared Function Rows(grid As DataGridView) As Integer
         Return grid.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow)
     End Function
@@ -60,20 +53,21 @@ Public Class UserTests
             Try
                 form.tsbtnworkUser.PerformClick() ' "User-Daten bearbeiten"
                 form.ToolStripButton5.PerformClick() ' "Neu hinzufügen"
-                Type(form, form.PRENAMETextBox, "Jonas")
-                Type(form, form.NAMETextBox1, "Krause")
-                Type(form, form.USERNAMETextBox, "jkrause")
-                Type(form, form.EMAILTextBox, "jonas@example.org")
+                form.PRENAMETextBox.Text = "Jonas"
+                form.NAMETextBox1.Text = "Krause"
+                form.USERNAMETextBox.Text = "jkrause"
+                form.EMAILTextBox.Text = "jonas@example.org"
                 form.ToolStripButton11.PerformClick() ' "Speichern"
                 Dim userId = CInt(Scalar("SELECT GUID FROM TBPM_USER WHERE USERNAME = 'jkrause' AND PRENAME = 'Jonas' AND NAME = 'Krause'"))
                 Assert.True(userId > 1)
 
                 form.ToolStripButton12.PerformClick() ' "Refresh"
                 form.TBPM_USERBindingSource.Position = RowOf(form.TBPM_USERDataGridView, 3, "jkrause")
-                Type(form, form.EMAILTextBox, "j.krause@example.org")
+                form.EMAILTextBox.Text = "j.krause@example.org"
+                form.ADMINCheckBox.Checked = True
                 form.ToolStripButton11.PerformClick()
                 Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM TBPM_USER WHERE GUID = " & userId &
-                                            " AND EMAIL = 'j.krause@example.org'")))
+                                            " AND EMAIL = 'j.krause@example.org' AND ADMIN = 1")))
                 Assert.Equal(Environment.UserName, Scalar("SELECT CHANGED_WHO FROM TBPM_USER WHERE GUID = " & userId))
 
                 Execute("INSERT INTO TBPROFILE_USER (PROFIL_ID, USER_ID, ADDED_WHO) VALUES (1, " & userId & ", 'TEST')")
