@@ -236,8 +236,9 @@ Partial Public Class frmProfileDesigner
         End If
 
         ' The index list depends on the selected profile's object type, so it is rebuilt on every
-        ' position change.
-        Indexe_eintragen()
+        ' position change once the form is shown (Load fills the profiles before the DMS is ready and
+        ' lists the indices itself at its end).
+        If formloaded Then Indexe_eintragen()
 
         ' Final indexes are only loaded while their tab is visible. Otherwise the tab-change
         ' handler loads them when the tab is opened.

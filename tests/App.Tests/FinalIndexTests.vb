@@ -26,6 +26,7 @@ Public Class FinalIndexTests
         Using boxes As New MessageBoxes()
             Dim form = Open()
             Try
+                Assert.False(boxes.Shown("Fehler bei Indexe_eintragen")) ' opening lists the indices once the DMS is ready
                 form.ToolStripButton2.PerformClick() ' "Neuen Index hinzufügen"
                 Assert.Contains("Titel", form.cmbIndexe.Items.Cast(Of String)())
                 form.cmbIndexe.SelectedItem = "Titel"
