@@ -236,8 +236,9 @@ Partial Public Class frmProfileDesigner
         End If
 
         ' The index list depends on the selected profile's object type, so it is rebuilt on every
-        ' position change.
-        Indexe_eintragen()
+        ' position change once the form is shown (Load fills the profiles before the DMS is ready and
+        ' lists the indices itself at its end).
+        If formloaded Then Indexe_eintragen()
 
         ' Final indexes are only loaded while their tab is visible. Otherwise the tab-change
         ' handler loads them when the tab is opened.
@@ -341,11 +342,14 @@ Partial Public Class frmProfileDesigner
 
     Public Sub Save_User()
         Try
+            ' Mono's EndEdit reads no bound field (.NET's does), so the fields are written first
+            For Each b As Binding In Me.TBPM_USERBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             Me.TBPM_USERBindingSource.EndEdit()
             If Me.BrilaZo.TBPM_USER.GetChanges Is Nothing Then
                 lblSaveUser.Visible = False
             Else
                 Me.CHANGED_WHOTextBox1.Text = Environment.UserName
+                Me.CHANGED_WHOTextBox1.DataBindings("Text").WriteValue() ' Mono's EndEdit reads no bound field
                 ' The user name is written into the text box after the first EndEdit, so this
                 ' second EndEdit is needed to carry it into the row before Update.
                 TBPM_USERBindingSource.EndEdit()
@@ -424,6 +428,7 @@ Partial Public Class frmProfileDesigner
             tstrpinfo.Visible = False
         Else
             Me.GEAENDERTWERTextBox.Text = Environment.UserName
+            Me.GEAENDERTWERTextBox.DataBindings("Text").WriteValue() ' Mono's EndEdit reads no bound field
             ' The editor name was written into the text box after the first EndEdit, so this
             ' second EndEdit is needed to carry it into the row before Update.
             Me.TBPM_KONFIGURATIONBindingSource.EndEdit()

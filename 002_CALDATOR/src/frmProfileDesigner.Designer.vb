@@ -2394,7 +2394,7 @@ Partial Class frmProfileDesigner
         '
         'RIGHT_FILE_DELETECheckBox
         '
-        Me.RIGHT_FILE_DELETECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TBPM_USERBindingSource, "RIGHT_FILE_DELETE", True))
+        Me.RIGHT_FILE_DELETECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TBPM_USERBindingSource, "RIGHT_FILE_DELETE", True))
         Me.RIGHT_FILE_DELETECheckBox.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RIGHT_FILE_DELETECheckBox.Location = New System.Drawing.Point(624, 66)
         Me.RIGHT_FILE_DELETECheckBox.Name = "RIGHT_FILE_DELETECheckBox"
@@ -2462,7 +2462,7 @@ Partial Class frmProfileDesigner
         '
         'ADMINCheckBox
         '
-        Me.ADMINCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TBPM_USERBindingSource, "ADMIN", True))
+        Me.ADMINCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TBPM_USERBindingSource, "ADMIN", True))
         Me.ADMINCheckBox.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ADMINCheckBox.Location = New System.Drawing.Point(520, 66)
         Me.ADMINCheckBox.Name = "ADMINCheckBox"
@@ -2524,7 +2524,7 @@ Partial Class frmProfileDesigner
         Me.TBPM_USERBindingNavigator.BindingSource = Me.TBPM_USERBindingSource
         Me.TBPM_USERBindingNavigator.CountItem = Me.ToolStripLabel3
         Me.TBPM_USERBindingNavigator.CountItemFormat = "von {0}  Usern"
-        Me.TBPM_USERBindingNavigator.DeleteItem = Me.ToolStripButton6
+        Me.TBPM_USERBindingNavigator.DeleteItem = Nothing
         Me.TBPM_USERBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton7, Me.ToolStripButton8, Me.ToolStripSeparator5, Me.ToolStripTextBox2, Me.ToolStripLabel3, Me.ToolStripSeparator6, Me.ToolStripButton9, Me.ToolStripButton10, Me.ToolStripSeparator7, Me.ToolStripButton5, Me.ToolStripButton6, Me.ToolStripButton11, Me.tsbtnworkUser, ToolStripButton4, Me.ToolStripButton12})
         Me.TBPM_USERBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.TBPM_USERBindingNavigator.MoveFirstItem = Me.ToolStripButton7
@@ -2988,7 +2988,7 @@ Partial Class frmProfileDesigner
         Me.TBPM_ERROR_LOGBindingNavigator.AddNewItem = Nothing
         Me.TBPM_ERROR_LOGBindingNavigator.BindingSource = Me.TBPM_ERROR_LOGBindingSource
         Me.TBPM_ERROR_LOGBindingNavigator.CountItem = Me.BindingNavigatorCountItem3
-        Me.TBPM_ERROR_LOGBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem1
+        Me.TBPM_ERROR_LOGBindingNavigator.DeleteItem = Nothing
         Me.TBPM_ERROR_LOGBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem3, Me.BindingNavigatorMovePreviousItem3, Me.BindingNavigatorSeparator9, Me.BindingNavigatorPositionItem3, Me.BindingNavigatorCountItem3, Me.BindingNavigatorSeparator10, Me.BindingNavigatorMoveNextItem3, Me.BindingNavigatorMoveLastItem3, Me.BindingNavigatorSeparator11, Me.BindingNavigatorDeleteItem1})
         Me.TBPM_ERROR_LOGBindingNavigator.Location = New System.Drawing.Point(3, 3)
         Me.TBPM_ERROR_LOGBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem3
