@@ -50,6 +50,8 @@ Public Class ClassEmail
                 'Other ports could also work keep in mind
                 'This method will send the email to the address specified on the SmtpClient
                 smtp.Send(mymail)
+                ' Releases the attached log file, so the logger can write to it again.
+                mymail.Attachments.Dispose()
 
                 If test Then MsgBox("Die Test-Email wurde erfolgreich versendet!", MsgBoxStyle.Information, "Erfolgsmeldung:")
 
