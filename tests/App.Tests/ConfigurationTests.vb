@@ -19,6 +19,7 @@ Public Class ConfigurationTests
 
     <Fact>
     Public Sub The_basic_settings_are_saved_with_the_editor()
+        Execute("UPDATE TBPM_KONFIGURATION SET EMAIL_ACTIVE = 0 WHERE GUID = 1")
         Using boxes As New MessageBoxes()
             Dim form = Open(2)
             Try

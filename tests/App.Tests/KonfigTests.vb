@@ -214,9 +214,6 @@ Public Class KonfigTests
                 Assert.Equal("127.0.0.1", CStr(Scalar("SELECT EMAIL_SMTP FROM TBPM_KONFIGURATION WHERE GUID = 1").ToString()))
             Finally
                 CloseForm(designer)
-                ' Opening the tab throws under Mono: its binding can't turn the Boolean EMAIL_ACTIVE into the check box's
-                ' CheckState (.NET converts it). Unhandled in the program, this ends it; the mail test itself works.
-                boxes.Errors.RemoveAll(Function(ex) TypeOf ex Is InvalidCastException AndAlso ex.Message.Contains("CheckState"))
                 For i = 0 To columns.Length - 1
                     Execute("UPDATE TBPM_KONFIGURATION SET " & columns(i) & " = " &
                             If(IsDBNull(original(i)), "NULL", "'" & CStr(original(i)).Replace("'", "''") & "'") & " WHERE GUID = 1")

@@ -96,11 +96,16 @@ Public Class MainWindowTests
                 Assert.Equal(5 * 60000, main.TimerReminder.Interval)
                 Global.My.MySettings.Default.IntervallReminder = CStr(0.01) ' under a second, so the test sees the reminder
                 main.Check_Timer_Notification()
+                Dim shown = Function()
+                                SyncLock balloons
+                                    Return balloons.Any(Function(b) b.Contains("Validation-Reminder") AndAlso b.Contains("Sie haben unerledigte Dokumente"))
+                                End SyncLock
+                            End Function
                 Dim until = Now.AddSeconds(10)
-                While Now < until AndAlso Not balloons.Any(Function(b) b.Contains("Sie haben unerledigte Dokumente"))
+                While Now < until AndAlso Not shown()
                     Application.DoEvents()
                 End While
-                Assert.Contains(balloons, Function(b) b.Contains("Validation-Reminder") AndAlso b.Contains("Sie haben unerledigte Dokumente"))
+                Assert.True(shown())
 
                 ' J7: hidden in the tray, a click on the icon brings the window back
                 main.Visible = False
