@@ -199,7 +199,7 @@ Partial Class frmControl_Detail
         '
         'READ_ONLYCheckBox
         '
-        Me.READ_ONLYCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TBPM_CONTROL_TABLEBindingSource, "READ_ONLY", True))
+        Me.READ_ONLYCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TBPM_CONTROL_TABLEBindingSource, "READ_ONLY", True))
         Me.READ_ONLYCheckBox.Location = New System.Drawing.Point(15, 177)
         Me.READ_ONLYCheckBox.Name = "READ_ONLYCheckBox"
         Me.READ_ONLYCheckBox.Size = New System.Drawing.Size(87, 24)
@@ -209,7 +209,7 @@ Partial Class frmControl_Detail
         '
         'LOAD_IDX_VALUECheckBox
         '
-        Me.LOAD_IDX_VALUECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TBPM_CONTROL_TABLEBindingSource, "LOAD_IDX_VALUE", True))
+        Me.LOAD_IDX_VALUECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TBPM_CONTROL_TABLEBindingSource, "LOAD_IDX_VALUE", True))
         Me.LOAD_IDX_VALUECheckBox.Location = New System.Drawing.Point(108, 177)
         Me.LOAD_IDX_VALUECheckBox.Name = "LOAD_IDX_VALUECheckBox"
         Me.LOAD_IDX_VALUECheckBox.Size = New System.Drawing.Size(120, 24)

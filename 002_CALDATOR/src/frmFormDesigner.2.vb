@@ -33,7 +33,7 @@ Partial Public Class frmFormDesigner
         ' in either case.
         Dim FrmControlDetail = Application.OpenForms().OfType(Of frmControl_Detail)()
         If FrmControlDetail.Any Then
-            frmControl_Detail.Close()
+            frmTableColumn.Close()
         End If
 
 

@@ -536,7 +536,7 @@ Partial Public Class frmFormDesigner
                 ' decides which settings apply. Tables are created with two columns and grids with
                 ' one, so more than one column means a table: the vector option is hidden and
                 ' vector indexes are listed.
-                COLUMN_GUID = Me.TBPM_CONTROL_TABLETableAdapter.getColumnID(CURRENT_CONTROL_ID, thisdgv.SelectedColumns(SelectedColumErranz).Name)
+                COLUMN_GUID = Me.TBPM_CONTROL_TABLETableAdapter.getColumnID(CURRENT_CONTROL_ID, thisdgv.SelectedColumns(SelectedColumErranz - 1).Name)
             End If
         Else
             Load_indexe()

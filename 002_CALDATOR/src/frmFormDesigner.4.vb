@@ -106,9 +106,6 @@ Partial Public Class frmFormDesigner
             Else
                 CURRENT_CONTROL = CType(sender, Control)
                 begin_location = e.Location
-                ' Holds the start mouse and control positions for this press. MovableCtrl_MouseUp
-                ' clears it again.
-                CURRENT_CONTROL.Tag = New clsDragInfo(Control.MousePosition, sender.Location)
                 _cmb.BringToFront()
                 m_Moving = True
                 CURRENT_CONTROL = CType(sender, Control)
@@ -120,8 +117,6 @@ Partial Public Class frmFormDesigner
     End Sub
     Private Sub MovableCtrl_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If CURRENT_CONTROL Is Nothing Then Exit Sub
-        ' The drag info placed in Tag during MouseDown lives only for one press.
-        CURRENT_CONTROL.Tag = Nothing
         If m_Moving = True Then
             m_Moving = False
             end_location = e.Location
@@ -286,7 +281,7 @@ Partial Public Class frmFormDesigner
             ' drops the save without a message, and anything else is shown.
             If ex.Message.ToLower.Contains("interne datatable") Or ex.Message.ToLower.Contains("internal index is corrupted") Then
                 Save_Control()
-            ElseIf ex.Message.ToLower.Contains("geöffneter datareader") Then
+            ElseIf ex.Message.ToLower.Contains("geöffneter datareader") Or ex.Message.ToLower.Contains("open datareader") Then
                 Exit Sub
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Save Control:")

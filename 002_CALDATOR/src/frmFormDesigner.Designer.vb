@@ -405,7 +405,7 @@ Partial Class frmFormDesigner
         '
         'LOAD_IDX_VALUECheckBox
         '
-        Me.LOAD_IDX_VALUECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TBPM_PROFILE_CONTROLSBindingSource, "LOAD_IDX_VALUE", True))
+        Me.LOAD_IDX_VALUECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TBPM_PROFILE_CONTROLSBindingSource, "LOAD_IDX_VALUE", True))
         Me.LOAD_IDX_VALUECheckBox.Location = New System.Drawing.Point(6, 185)
         Me.LOAD_IDX_VALUECheckBox.Name = "LOAD_IDX_VALUECheckBox"
         Me.LOAD_IDX_VALUECheckBox.Size = New System.Drawing.Size(121, 24)
@@ -426,7 +426,7 @@ Partial Class frmFormDesigner
         '
         'READ_ONLYCheckBox
         '
-        Me.READ_ONLYCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TBPM_PROFILE_CONTROLSBindingSource, "READ_ONLY", True))
+        Me.READ_ONLYCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TBPM_PROFILE_CONTROLSBindingSource, "READ_ONLY", True))
         Me.READ_ONLYCheckBox.Location = New System.Drawing.Point(6, 164)
         Me.READ_ONLYCheckBox.Name = "READ_ONLYCheckBox"
         Me.READ_ONLYCheckBox.Size = New System.Drawing.Size(86, 24)
@@ -504,7 +504,7 @@ Partial Class frmFormDesigner
         '
         'VALIDATIONCheckBox
         '
-        Me.VALIDATIONCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TBPM_PROFILE_CONTROLSBindingSource, "VALIDATION", True))
+        Me.VALIDATIONCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TBPM_PROFILE_CONTROLSBindingSource, "VALIDATION", True))
         Me.VALIDATIONCheckBox.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VALIDATIONCheckBox.Location = New System.Drawing.Point(6, 143)
         Me.VALIDATIONCheckBox.Name = "VALIDATIONCheckBox"
@@ -806,7 +806,7 @@ Partial Class frmFormDesigner
         'X_LOCTextBox
         '
         Me.X_LOCTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.X_LOCTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TBPM_PROFILE_CONTROLSBindingSource, "X_LOC", True))
+        Me.X_LOCTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TBPM_PROFILE_CONTROLSBindingSource, "X_LOC", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X_LOCTextBox.Location = New System.Drawing.Point(15, 431)
         Me.X_LOCTextBox.Name = "X_LOCTextBox"
         Me.X_LOCTextBox.ReadOnly = True
@@ -816,7 +816,7 @@ Partial Class frmFormDesigner
         'Y_LOCTextBox
         '
         Me.Y_LOCTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Y_LOCTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TBPM_PROFILE_CONTROLSBindingSource, "Y_LOC", True))
+        Me.Y_LOCTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TBPM_PROFILE_CONTROLSBindingSource, "Y_LOC", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Y_LOCTextBox.Location = New System.Drawing.Point(137, 431)
         Me.Y_LOCTextBox.Name = "Y_LOCTextBox"
         Me.Y_LOCTextBox.ReadOnly = True
@@ -826,7 +826,7 @@ Partial Class frmFormDesigner
         'CHANGED_WHOTextBox
         '
         Me.CHANGED_WHOTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.CHANGED_WHOTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TBPM_PROFILE_CONTROLSBindingSource, "CHANGED_WHO", True))
+        Me.CHANGED_WHOTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TBPM_PROFILE_CONTROLSBindingSource, "CHANGED_WHO", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CHANGED_WHOTextBox.Location = New System.Drawing.Point(15, 483)
         Me.CHANGED_WHOTextBox.Name = "CHANGED_WHOTextBox"
         Me.CHANGED_WHOTextBox.Size = New System.Drawing.Size(222, 23)
@@ -881,7 +881,7 @@ Partial Class frmFormDesigner
         'HEIGHTTextBox
         '
         Me.HEIGHTTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.HEIGHTTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TBPM_PROFILE_CONTROLSBindingSource, "HEIGHT", True))
+        Me.HEIGHTTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TBPM_PROFILE_CONTROLSBindingSource, "HEIGHT", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.HEIGHTTextBox.Location = New System.Drawing.Point(253, 431)
         Me.HEIGHTTextBox.Name = "HEIGHTTextBox"
         Me.HEIGHTTextBox.ReadOnly = True
@@ -891,7 +891,7 @@ Partial Class frmFormDesigner
         'WIDTHTextBox
         '
         Me.WIDTHTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.WIDTHTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TBPM_PROFILE_CONTROLSBindingSource, "WIDTH", True))
+        Me.WIDTHTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TBPM_PROFILE_CONTROLSBindingSource, "WIDTH", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.WIDTHTextBox.Location = New System.Drawing.Point(331, 431)
         Me.WIDTHTextBox.Name = "WIDTHTextBox"
         Me.WIDTHTextBox.ReadOnly = True
