@@ -23,7 +23,7 @@ Public Class ClassDatabase
                         Else
                             Conn = "Server=" & tbConnection.Rows(0)("SERVER") & ";Database=" & tbConnection.Rows(0)("DATENBANK") & ";User Id=" & tbConnection.Rows(0)("USERNAME") & ";Password=" & tbConnection.Rows(0)("USERNAME") & ";Password=" & tbConnection.Rows(0)("PASSWORD") & ";"
                         End If
-                    Case "Oracle"
+                    Case "Oracle", "ORACLE"
                         If tbConnection.Rows(0)("BEMERKUNG").ToString.Contains("without tnsnames") Then
                             Conn = "Data Source=(DESCRIPTION=(ADDRESS_LIST=(ADDRESS=(PROTOCOL=TCP)(HOST=" & tbConnection.Rows(0)("SERVER") & ")(PORT=1521)))(CONNECT_DATA=(SERVER=DEDICATED)(SERVICE_NAME=" & tbConnection.Rows(0)("DATENBANK") & ")));User Id=" & tbConnection.Rows(0)("USERNAME") & ";Password=" & tbConnection.Rows(0)("PASSWORD") & ";"
                         Else
