@@ -495,7 +495,7 @@ Partial Class frmConnection
         '
         'GEANDERTWERTextBox
         '
-        Me.GEANDERTWERTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TBPM_CONNECTIONBindingSource, "GEANDERTWER", True))
+        Me.GEANDERTWERTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TBPM_CONNECTIONBindingSource, "GEANDERTWER", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.GEANDERTWERTextBox.Location = New System.Drawing.Point(504, 270)
         Me.GEANDERTWERTextBox.Name = "GEANDERTWERTextBox"
         Me.GEANDERTWERTextBox.ReadOnly = True

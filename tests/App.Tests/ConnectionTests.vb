@@ -11,7 +11,7 @@ Public Class ConnectionTests
     End Function
 
     <Fact>
-    Public Sub A_tested_SQL_Server_connection_is_added_and_deleted()
+    Public Sub A_tested_SQL_Server_connection_is_added_edited_and_deleted()
         Using boxes As New MessageBoxes()
             Dim form = Open()
             Try
@@ -30,11 +30,15 @@ Public Class ConnectionTests
                 Assert.Equal("MS-SQL", Scalar("SELECT SQL_PROVIDER FROM TBPM_CONNECTION WHERE BEZEICHNUNG = 'Stand-in'"))
                 form.TBPM_CONNECTIONBindingSource.Position = form.TBPM_CONNECTIONBindingSource.Find("BEZEICHNUNG", "Stand-in")
                 Application.DoEvents()
+                form.TBPM_CONNECTIONDataGridView.CurrentRow.Cells(1).Value = "Stand-in SQL" ' "Bezeichnung" edited in the grid
+                form.TBPM_CONNECTIONBindingNavigatorSaveItem.PerformClick() ' "Daten speichern"
+                Assert.True(boxes.Shown("Änderungen wurden erfolgreich gespeichert!"))
+                Assert.Equal(Environment.UserName, Scalar("SELECT GEANDERTWER FROM TBPM_CONNECTION WHERE BEZEICHNUNG = 'Stand-in SQL'"))
                 form.ToolStripButton2.PerformClick() ' "Lösche Verbindung", confirmed
-                Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM TBPM_CONNECTION WHERE BEZEICHNUNG = 'Stand-in'")))
+                Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM TBPM_CONNECTION WHERE BEZEICHNUNG LIKE 'Stand-in%'")))
             Finally
                 CloseForm(form)
-                Execute("DELETE FROM TBPM_CONNECTION WHERE BEZEICHNUNG = 'Stand-in'")
+                Execute("DELETE FROM TBPM_CONNECTION WHERE BEZEICHNUNG LIKE 'Stand-in%'")
             End Try
         End Using
     End Sub
