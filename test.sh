@@ -9,7 +9,8 @@ dotnet build CALDATOR.slnx -c Release -nologo -v q
 source ./stubs/run-env.sh
 standins_start "$RUN" tests/App.Tests/TestData/CALDATOR.sql tests/App.Tests/TestData/dms
 trap standins_stop EXIT
-test=(dotnet test tests/App.Tests/App.Tests.vbproj -c Release --no-build -nologo "$@")
+# a test that hangs is ended after 5 minutes and named
+test=(dotnet test tests/App.Tests/App.Tests.vbproj -c Release --no-build -nologo --blame-hang-timeout 5m --blame-hang-dump-type none "$@")
 [ -n "${DISPLAY:-}" ] || test=(xvfb-run -a -s "-screen 0 1280x1024x24" "${test[@]}")
 rc=0; DOTNET_CLI_UI_LANGUAGE=en "${test[@]}" | tee "$RUN/test.log" || rc=$?
 sed -n 's/.*Failed: *\([0-9]*\), Passed: *\([0-9]*\).*/\2 passed, \1 failed/p' "$RUN/test.log" | tail -1

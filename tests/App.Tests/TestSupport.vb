@@ -71,6 +71,8 @@ Public NotInheritable Class MessageBoxes
     Public ReadOnly Errors As New List(Of Exception)
 
     Public Sub New()
+        ' the program's windows post to this thread as under Application.Run (xunit leaves another context here)
+        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         AddHandler Application.ThreadException, AddressOf Failed
         ' its own thread, so that the thread pool stays free for the program's background workers
         watcher = New Thread(Sub()
