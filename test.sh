@@ -13,5 +13,10 @@ trap standins_stop EXIT
 test=(dotnet test tests/App.Tests/App.Tests.vbproj -c Release --no-build -nologo --blame-hang-timeout 5m --blame-hang-dump-type none "$@")
 [ -n "${DISPLAY:-}" ] || test=(xvfb-run -a -s "-screen 0 1280x1024x24" "${test[@]}")
 rc=0; DOTNET_CLI_UI_LANGUAGE=en "${test[@]}" | tee "$RUN/test.log" || rc=$?
+# Mono's native Windows Forms layer now and then ends the test host (a crash, not a failed test): run once more then
+if [ $rc -ne 0 ] && grep -q 'Test Run Aborted' "$RUN/test.log"; then
+  echo "The test host ended abnormally; running the tests once more."
+  rc=0; DOTNET_CLI_UI_LANGUAGE=en "${test[@]}" | tee "$RUN/test.log" || rc=$?
+fi
 sed -n 's/.*Failed: *\([0-9]*\), Passed: *\([0-9]*\).*/\2 passed, \1 failed/p' "$RUN/test.log" | tail -1
 exit $rc

@@ -7,21 +7,12 @@ Public Class AdminConsoleTests
         Return Convert.ToBase64String(Encoding.UTF8.GetBytes(text))
     End Function
 
-    Private Shared Function Start() As frmMain
-        ERROR_STATE = ""
-        UseStandIn()
-        Dim main As New frmMain()
-        main.Show()
-        Application.DoEvents()
-        Return main
-    End Function
-
     <Fact>
     Public Sub The_admin_login_opens_the_console_with_the_stored_password_only()
         Execute("UPDATE TBPM_KONFIGURATION SET ADMIN_SECURITY = 1, ADMIN_PW = '" & Base64("Geheim1") & "' WHERE GUID = 1")
         Try
             Using boxes As New MessageBoxes()
-                Dim main = Start()
+                Dim main = StartProgram()
                 Dim designerOpened As Boolean
                 Dim login = Dialogs.Once(Of frmLoginAdmin)(Sub(f)
                                                        f.txtPW.Text = "falsch"

@@ -12,11 +12,6 @@ Public Class FinalIndexTests
         Return form
     End Function
 
-    ''' <summary>Raises a control's event as a user's click does, through its protected On… method.</summary>
-    Friend Shared Sub Raise(control As Control, method As String, e As EventArgs)
-        control.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {e})
-    End Sub
-
     Private Shared Function Count(where As String) As Integer
         Return CInt(Scalar("SELECT COUNT(*) FROM TBPM_PROFILE_FINAL_INDEXING WHERE " & where))
     End Function

@@ -15,14 +15,6 @@ Public Class FormDesignerTests
         Return form
     End Function
 
-    ''' <summary>Raises a control's event as Windows Forms does, through its protected On... method.</summary>
-    Private Shared Sub Raise(control As Control, method As String, e As EventArgs)
-        Dim m = GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing)
-        If m Is Nothing Then m = control.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing)
-        m.Invoke(control, {e})
-        Application.DoEvents()
-    End Sub
-
     ''' <summary>Drops a toolbox item (its drag text) on the design panel at the given panel point.</summary>
     Private Shared Function Drop(form As frmFormDesigner, item As String, at As Drawing.Point) As Control
         Dim before = form.pnldesigner.Controls.Cast(Of Control)().ToList()

@@ -45,7 +45,7 @@ Public Class KonfigTests
                 k.txtServer.Text = "127.0.0.1," & Environment.GetEnvironmentVariable("SQL_PORT")
                 k.txtUser.Text = "sa"
                 k.txtPasswort.Text = "caldator"
-                MainWindowTests.Raise(k.cmbDatenbank, "OnClick", EventArgs.Empty) ' lists the databases by sp_databases
+                Raise(k.cmbDatenbank, "OnClick", EventArgs.Empty) ' lists the databases by sp_databases
                 Assert.Contains("CALDATOR", k.cmbDatenbank.Items.Cast(Of Object).Select(Function(o) o.ToString()))
                 k.cmbDatenbank.DroppedDown = False
                 k.cmbDatenbank.Text = "CALDATOR"

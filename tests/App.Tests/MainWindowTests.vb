@@ -4,21 +4,6 @@ Imports System.IO
 Imports System.Reflection
 
 Public Class MainWindowTests
-    ''' <summary>Raises a control's event as Windows does, through its protected On... method.</summary>
-    Friend Shared Sub Raise(target As Object, onMethod As String, e As EventArgs)
-        target.GetType().GetMethod(onMethod, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public,
-                                   Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
-    End Sub
-
-    Private Shared Function Start() As frmMain
-        ERROR_STATE = ""
-        UseStandIn()
-        Dim main As New frmMain()
-        main.Show()
-        Application.DoEvents()
-        Return main
-    End Function
-
     <Fact>
     Public Sub A_first_start_asks_for_the_connection_saves_it_and_starts()
         Dim config = Path.Combine(Application.UserAppDataPath, "UserConfig.xml")
@@ -89,7 +74,7 @@ Public Class MainWindowTests
                                   End SyncLock
                               End If
                           End Sub
-            Dim main = Start()
+            Dim main = StartProgram()
             Try
                 ' the interval comes from My.Settings.IntervallReminder in minutes (default 5)
                 Assert.True(main.TimerReminder.Enabled)
@@ -132,7 +117,7 @@ Public Class MainWindowTests
                               texts.Add(about.lblVersion.Text)
                               about.BeginInvoke(New Action(AddressOf about.OKButton.PerformClick))
                           End Sub
-            Dim main = Start()
+            Dim main = StartProgram()
             Try
                 main.ToolStripButton2.PerformClick() ' the info icon; returns when the about box is closed
                 Dim app = GetType(frmAbout).Assembly
@@ -163,7 +148,7 @@ Public Class MainWindowTests
                                                              lic.Close()
                                                          End Sub))
                           End Sub
-            Dim main = Start()
+            Dim main = StartProgram()
             Try
                 Raise(main, "OnKeyUp", New KeyEventArgs(Keys.F12))
                 Assert.Equal(1, opened)

@@ -1,19 +1,10 @@
 ' The start of the program (splash with its steps, main window), its profile list and quitting: jobs J1, J3, J37.
 Public Class StartTests
-    Private Shared Function Start(boxes As MessageBoxes) As frmMain
-        ERROR_STATE = ""
-        UseStandIn()
-        Dim main As New frmMain() ' shows the splash, which runs the start steps, first
-        main.Show()
-        Application.DoEvents()
-        Return main
-    End Function
-
     <Fact>
     Public Sub A_configured_user_reaches_the_profile_list_with_the_pending_file_count()
         Execute("UPDATE TBPM_PROFILE_FILES SET EDIT = 0, IN_WORK = 0, ACTIVE = 1")
         Using boxes As New MessageBoxes()
-            Dim main = Start(boxes)
+            Dim main = StartProgram()
             Try
                 Assert.Equal(1, main.ListViewProfile.Items.Count)
                 Assert.Equal("Belege pruefen", main.ListViewProfile.Items(0).Text)
@@ -34,7 +25,7 @@ Public Class StartTests
         Execute("UPDATE TBPM_USER SET USERNAME = 'nobody' WHERE USERNAME = '" & user & "'")
         Try
             Using boxes As New MessageBoxes()
-                Dim main = Start(boxes)
+                Dim main = StartProgram()
                 Assert.Equal("NO USER", ERROR_STATE)
                 Assert.True(boxes.Shown("nicht für die Nutzung von ProcessManager freigegeben"))
                 Dim until = Now.AddSeconds(10)
@@ -54,7 +45,7 @@ Public Class StartTests
     <Fact>
     Public Sub Quitting_logs_the_user_out()
         Using boxes As New MessageBoxes()
-            Dim main = Start(boxes)
+            Dim main = StartProgram()
             Assert.True(CBool(Scalar("SELECT LOGGED_IN FROM TBPM_USER WHERE USERNAME = '" & Environment.UserName & "'")))
             CloseForm(main)
             Assert.False(CBool(Scalar("SELECT LOGGED_IN FROM TBPM_USER WHERE USERNAME = '" & Environment.UserName & "'")))

@@ -30,6 +30,23 @@ Public Module TestSupport
         Global.My.MySettings.Default.Reset()
     End Sub
 
+    ''' <summary>The program's start as My.Application makes it: the main window, whose splash runs the start steps first.</summary>
+    Public Function StartProgram() As frmMain
+        ERROR_STATE = ""
+        UseStandIn()
+        Dim main As New frmMain()
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    ''' <summary>Raises an event as Windows Forms does, through the protected On... method, and lets it run.</summary>
+    Public Sub Raise(target As Object, onMethod As String, e As EventArgs)
+        target.GetType().GetMethod(onMethod, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public,
+                                   Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Closes a form as the user does and lets its closing run to the end.</summary>
     Public Sub CloseForm(form As Form)
         form.Close()

@@ -26,11 +26,11 @@ Public Class UserTests
         Using boxes As New MessageBoxes()
             Dim form = Open()
             Try
-                FinalIndexTests.Raise(form.TBPM_PROFILE_ZuordnungDataGridView, "OnSelectionChanged", EventArgs.Empty) ' profile chosen
+                Raise(form.TBPM_PROFILE_ZuordnungDataGridView, "OnSelectionChanged", EventArgs.Empty) ' profile chosen
                 Assert.Equal(1, Rows(form.TBPROFILE_USERDataGridView))
                 ' the user's row dragged (its first cell as text) and dropped on the assignment grid
                 Dim drag As New DataObject(DataFormats.Text, form.TBPM_USERDataGridView(0, RowOf(form.TBPM_USERDataGridView, 3, "lweber")).Value.ToString())
-                FinalIndexTests.Raise(form.TBPROFILE_USERDataGridView, "OnDragDrop", New DragEventArgs(drag, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                Raise(form.TBPROFILE_USERDataGridView, "OnDragDrop", New DragEventArgs(drag, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
                 Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM TBPROFILE_USER WHERE PROFIL_ID = 1 AND USER_ID = " & userId)))
                 Assert.Equal(2, Rows(form.TBPROFILE_USERDataGridView))
 
