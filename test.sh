@@ -15,7 +15,9 @@ test=(dotnet test tests/App.Tests/App.Tests.vbproj -c Release --no-build -nologo
 rc=0; DOTNET_CLI_UI_LANGUAGE=en "${test[@]}" | tee "$RUN/test.log" || rc=$?
 # Mono's native Windows Forms layer now and then ends the test host (a crash, not a failed test): run once more then
 if [ $rc -ne 0 ] && grep -q 'Test Run Aborted' "$RUN/test.log"; then
-  echo "The test host ended abnormally; running the tests once more."
+  echo "The test host ended abnormally; running the tests once more, on fresh stand-ins."
+  standins_stop; cp "$RUN/test.log" "$RUN.aborted.log"
+  standins_start "$RUN" tests/App.Tests/TestData/CALDATOR.sql tests/App.Tests/TestData/dms
   rc=0; DOTNET_CLI_UI_LANGUAGE=en "${test[@]}" | tee "$RUN/test.log" || rc=$?
 fi
 sed -n 's/.*Failed: *\([0-9]*\), Passed: *\([0-9]*\).*/\2 passed, \1 failed/p' "$RUN/test.log" | tail -1
