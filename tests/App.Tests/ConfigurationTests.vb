@@ -2,10 +2,7 @@
 ' log, tab "Log" (J30).
 Public Class ConfigurationTests
     Private Shared Function Open(tab As Integer) As frmProfileDesigner
-        UseStandIn()
-        Dim form As New frmProfileDesigner()
-        form.Show()
-        Application.DoEvents()
+        Dim form = ShowForm(Of frmProfileDesigner)()
         form.TabControl1.SelectedIndex = tab
         Application.DoEvents()
         Return form

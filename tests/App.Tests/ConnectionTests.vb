@@ -3,11 +3,7 @@ Imports System.IO
 
 Public Class ConnectionTests
     Private Shared Function Open() As frmConnection
-        UseStandIn()
-        Dim form As New frmConnection() ' the admin console opens it with ShowDialog
-        form.Show()
-        Application.DoEvents()
-        Return form
+        Return ShowForm(Of frmConnection)() ' the admin console opens it with ShowDialog
     End Function
 
     <Fact>

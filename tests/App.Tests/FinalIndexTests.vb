@@ -3,10 +3,7 @@
 Public Class FinalIndexTests
     ''' <summary>Opens the admin console as the program does and shows the profile's final indices.</summary>
     Friend Shared Function Open() As frmProfileDesigner
-        UseStandIn()
-        Dim form As New frmProfileDesigner()
-        form.Show()
-        Application.DoEvents()
+        Dim form = ShowForm(Of frmProfileDesigner)()
         form.tabctrl_Profilkonfig.SelectedIndex = 1
         Application.DoEvents()
         Return form

@@ -4,15 +4,11 @@ Imports System.Reflection
 
 Public Class FormDesignerTests
     Private Shared Function Open() As frmFormDesigner
-        UseStandIn()
         ' as the profile designer's "Form Designer" button does
         CURRENT_ProfilGUID = 1
         CURRENT_OBJECTTYPE = "Dokument"
         CURRENT_ProfilName = "Pruefung"
-        Dim form As New frmFormDesigner()
-        form.Show()
-        Application.DoEvents()
-        Return form
+        Return ShowForm(Of frmFormDesigner)()
     End Function
 
     ''' <summary>Drops a toolbox item (its drag text) on the design panel at the given panel point.</summary>

@@ -7,11 +7,7 @@ Public Class ProfileTests
     ''' <summary>The admin console as the main window opens it, after the start's settings and log.</summary>
     Private Shared Function Open() As frmProfileDesigner
         Call New ClassInit().InitLogger()
-        UseStandIn()
-        Dim designer As New frmProfileDesigner()
-        designer.Show()
-        Application.DoEvents()
-        Return designer
+        Return ShowForm(Of frmProfileDesigner)()
     End Function
 
     ''' <summary>A second profile, named name, with a control, a column of it, a final index, a log entry, a user and a queued file.</summary>

@@ -1,11 +1,7 @@
 ' SQL-Admin (frmSQL_Admin): ad-hoc SQL on the program's database, job J32.
 Public Class SqlAdminTests
     Private Shared Function Open() As frmSQL_Admin
-        UseStandIn()
-        Dim form As New frmSQL_Admin() ' the admin console opens it with ShowDialog
-        form.Show()
-        Application.DoEvents()
-        Return form
+        Return ShowForm(Of frmSQL_Admin)() ' the admin console opens it with ShowDialog
     End Function
 
     <Fact>

@@ -40,6 +40,15 @@ Public Module TestSupport
         Return main
     End Function
 
+    ''' <summary>Shows a window as the program opens it, with the settings loaded as at a start.</summary>
+    Public Function ShowForm(Of T As {Form, New})() As T
+        UseStandIn()
+        Dim form As New T()
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
     ''' <summary>Raises an event as Windows Forms does, through the protected On... method, and lets it run.</summary>
     Public Sub Raise(target As Object, onMethod As String, e As EventArgs)
         target.GetType().GetMethod(onMethod, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public,

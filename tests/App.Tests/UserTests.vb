@@ -2,10 +2,7 @@
 ' (J27) and users added from a directory group through the directory stand-in's demo data, directory.xml (J28).
 Public Class UserTests
     Private Shared Function Open() As frmProfileDesigner
-        UseStandIn()
-        Dim form As New frmProfileDesigner()
-        form.Show()
-        Application.DoEvents()
+        Dim form = ShowForm(Of frmProfileDesigner)()
         form.TabControl1.SelectedIndex = 1
         Application.DoEvents()
         Return form
