@@ -11,7 +11,7 @@ standins_start "$RUN" tests/App.Tests/TestData/CALDATOR.sql tests/App.Tests/Test
 trap standins_stop EXIT
 # a test that hangs is ended after 5 minutes and named
 test=(dotnet test tests/App.Tests/App.Tests.vbproj -c Release --no-build -nologo --blame-hang-timeout 5m --blame-hang-dump-type none "$@")
-[ -n "${DISPLAY:-}" ] || test=(xvfb-run -a -s "-screen 0 1280x1024x24" "${test[@]}")
+[ -n "${DISPLAY:-}" ] || test=(xvfb-run -a -s "-screen 0 1600x1200x24" "${test[@]}")
 rc=0; DOTNET_CLI_UI_LANGUAGE=en "${test[@]}" | tee "$RUN/test.log" || rc=$?
 # Mono's native Windows Forms layer now and then ends the test host (a crash, not a failed test): run once more then
 if [ $rc -ne 0 ] && grep -q 'Test Run Aborted' "$RUN/test.log"; then

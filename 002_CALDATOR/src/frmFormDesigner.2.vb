@@ -90,18 +90,18 @@ Partial Public Class frmFormDesigner
     End Sub
 
     Private Sub btnlabel_MouseMove(sender As Object, e As MouseEventArgs) Handles btnlabel.MouseMove
+        ' DoDragDrop does not return until the drop ends. Resetting the flag before it starts only
+        ' one drag per button press (Mono's drag loop sends the button another MouseMove).
         If MouseIsDown Then
+            MouseIsDown = False
             btnlabel.DoDragDrop("lbl", DragDropEffects.Copy)
         End If
-        ' DoDragDrop does not return until the drop ends. Resetting the flag afterwards starts
-        ' only one drag per button press.
-        MouseIsDown = False
     End Sub
     Private Sub btntextbox_MouseMove(sender As Object, e As MouseEventArgs) Handles btntextbox.MouseMove
         If MouseIsDown Then
+            MouseIsDown = False
             btntextbox.DoDragDrop("txt", DragDropEffects.Copy)
         End If
-        MouseIsDown = False
     End Sub
 
     ''' <summary>

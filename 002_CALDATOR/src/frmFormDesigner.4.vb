@@ -257,6 +257,8 @@ Partial Public Class frmFormDesigner
             End If
             ' Commits pending bound edits to the row so GetChanges can see them. Without it, edits
             ' still in the text boxes would be reported as no change.
+            ' Mono's EndEdit reads no bound field (.NET's does), so the fields are written first
+            For Each b As Binding In Me.TBPM_PROFILE_CONTROLSBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             Me.TBPM_PROFILE_CONTROLSBindingSource.EndEdit()
             If Not Me.BrilaZo.TBPM_PROFILE_CONTROLS.GetChanges Is Nothing Then
                 Me.CHANGED_WHOTextBox.Text = Environment.UserName
@@ -312,9 +314,9 @@ Partial Public Class frmFormDesigner
         ' MouseIsDown is reset after one check, so a single press starts at most one drag. The
         ' string payload names the kind of control to create when it is dropped.
         If MouseIsDown Then
+            MouseIsDown = False
             btncmb.DoDragDrop("cmb", DragDropEffects.Copy)
         End If
-        MouseIsDown = False
     End Sub
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxAuswahlliste.CheckedChanged
         If CheckBoxAuswahlliste.Checked = True Then
@@ -413,27 +415,27 @@ Partial Public Class frmFormDesigner
 
     Private Sub Button2_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btndtp.MouseMove
         If MouseIsDown Then
+            MouseIsDown = False
             btndtp.DoDragDrop("dtp", DragDropEffects.Copy)
         End If
-        MouseIsDown = False
     End Sub
     Private Sub btnVektor_MouseMove(sender As Object, e As MouseEventArgs) Handles btnVektor.MouseMove
         If MouseIsDown Then
+            MouseIsDown = False
             btnVektor.DoDragDrop("dgv", DragDropEffects.Copy)
         End If
-        MouseIsDown = False
     End Sub
     Private Sub btnTabelle_MouseMove(sender As Object, e As MouseEventArgs) Handles btnTabelle.MouseMove
         If MouseIsDown Then
+            MouseIsDown = False
             btnVektor.DoDragDrop("tb", DragDropEffects.Copy)
         End If
-        MouseIsDown = False
     End Sub
     Private Sub Button1_MouseMove(sender As Object, e As MouseEventArgs) Handles btnCheckbox.MouseMove
         If MouseIsDown Then
+            MouseIsDown = False
             btnCheckbox.DoDragDrop("chk", DragDropEffects.Copy)
         End If
-        MouseIsDown = False
     End Sub
     ''' <summary>
     ''' rbIndex and rbVektor switch the same fields in opposite ways: a combo box for an index, or a

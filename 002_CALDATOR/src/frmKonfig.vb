@@ -309,9 +309,13 @@ Public Class frmKonfig
         plist = Process.GetProcesses
         For Each proc In plist
             ' Every process except those named svchost is listed, one name per line.
-            If proc.ProcessName <> "svchost" Then
-                message = message & proc.ProcessName & vbNewLine
-            End If
+            Try
+                If proc.ProcessName <> "svchost" Then
+                    message = message & proc.ProcessName & vbNewLine
+                End If
+            Catch ex As InvalidOperationException
+                ' Mono reads the name only now: a process that has ended since GetProcesses is passed over
+            End Try
         Next
         MsgBox("Liste der Processnames: " & vbNewLine & message, MsgBoxStyle.Information)
     End Sub

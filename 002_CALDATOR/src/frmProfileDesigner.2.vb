@@ -117,11 +117,14 @@ Partial Public Class frmProfileDesigner
 
     Public Sub Refresh_Profildaten()
         Try
-
+            ' A position change during the profiles' fill refills the final indices; Mono's fill of those checks the
+            ' whole DataSet's constraints, the half-filled profiles too (NullReferenceException): checked once, after.
+            Me.BrilaZo.EnforceConstraints = False
             Me.TBPM_PROFILETableAdapter.Fill(Me.BrilaZo.TBPM_PROFILE)
             Me.TBPM_TYPETableAdapter.Fill(Me.BrilaZo.TBPM_TYPE)
             Me.TBPM_KONFIGURATIONTableAdapter.Fill(Me.BrilaZo.TBPM_KONFIGURATION)
             Me.TBPM_USERTableAdapter.Fill(Me.BrilaZo.TBPM_USER)
+            Me.BrilaZo.EnforceConstraints = True
         Catch ex As Exception
             MsgBox("Fehler bei Refresh_Profildaten: " & vbNewLine & ex.Message, MsgBoxStyle.Critical, "Achtung:")
         End Try
@@ -207,6 +210,8 @@ Partial Public Class frmProfileDesigner
         Try
 
 
+            ' Mono's EndEdit reads no bound field (.NET's does), so the fields are written first
+            For Each b As Binding In Me.TBPM_PROFILEBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             Me.TBPM_PROFILEBindingSource.EndEdit()
 
             If Me.BrilaZo.TBPM_PROFILE.GetChanges Is Nothing Then
@@ -423,6 +428,8 @@ Partial Public Class frmProfileDesigner
 
     Public Sub Save_Konfiguration()
         ' There is no Try here, so database errors reach the caller.
+        ' Mono's EndEdit reads no bound field (.NET's does), so the fields are written first
+        For Each b As Binding In Me.TBPM_KONFIGURATIONBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
         Me.TBPM_KONFIGURATIONBindingSource.EndEdit()
         If Me.BrilaZo.TBPM_KONFIGURATION.GetChanges Is Nothing Then
             tstrpinfo.Visible = False

@@ -536,8 +536,12 @@ Partial Public Class frmProfileDesigner
                 MsgBox("Bitte wählen Sie einen Index!", MsgBoxStyle.Exclamation)
                 Return
             End If
-            ' In insert mode the row is written before the designer opens.
+            ' In insert mode the row is written before the designer opens, which opens that row: the grid is
+            ' refilled and the new row (the highest GUID) is loaded as a click on it does.
             TBPM_PROFILE_FINAL_INDEXINGTableAdapter.CmdInsert(PROFILGUIDTextBox.Text, cmbIndexe2.Text, "SQL-Command", Environment.UserName, ConID, SQL_COMMANDTextBox.Text)
+            Refresh_Final_indexe()
+            TBPM_PROFILE_FINAL_INDEXINGBindingSource.Position = TBPM_PROFILE_FINAL_INDEXINGBindingSource.Find("GUID", BrilaZo.TBPM_PROFILE_FINAL_INDEXING.Compute("MAX(GUID)", ""))
+            TBPM_PROFILE_FINAL_INDEXINGDataGridView_CellClick(TBPM_PROFILE_FINAL_INDEXINGDataGridView, Nothing)
         End If
         Dim currentrow As Integer = TBPM_PROFILE_FINAL_INDEXINGDataGridView.CurrentRow.Index
         Dim IndexID As Integer = CType(TBPM_PROFILE_FINAL_INDEXINGDataGridView(0, currentrow).Value, Integer)

@@ -26,9 +26,13 @@ Public NotInheritable Class frmSplash
         procs = Process.GetProcesses
 
         For Each p In procs
-            If p.ProcessName.Contains("lobal_Indexe") Then
-                procCount += 1
-            End If
+            Try
+                If p.ProcessName.Contains("lobal_Indexe") Then
+                    procCount += 1
+                End If
+            Catch ex As InvalidOperationException
+                ' Mono reads the name only now: a process that has ended since GetProcesses is passed over
+            End Try
         Next
 
         InitProgram()

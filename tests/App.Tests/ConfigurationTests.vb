@@ -29,16 +29,19 @@ Public Class ConfigurationTests
                 Type(form, form.EMAIL_FROMTextBox, "pm@example.org")
                 Type(form, form.EMAIL_SMTPTextBox, "127.0.0.1")
                 Type(form, form.EMAIL_REMINDER_HEADERTextBox, "Guten Tag,")
+                form.INTERVALL_CKECK_NO_OF_FILESNumericUpDown.UpButton() ' the reminder interval, changed with its arrow (takes no focus)
+                Dim interval = CInt(form.INTERVALL_CKECK_NO_OF_FILESNumericUpDown.Value)
                 form.ActiveControl = form.btnSaveKonfig
                 form.btnSaveKonfig.PerformClick() ' "Speichern Grundeinstellungen"
                 Assert.Equal("Konfiguration wurde erfolgreich gespeichert", form.tstrpinfo.Text)
                 Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM TBPM_KONFIGURATION WHERE GUID = 1 AND VEKTOR_DELIMITER = '|' AND EMAIL_ACTIVE = 1 " &
-                                            "AND EMAIL_FROM = 'pm@example.org' AND EMAIL_SMTP = '127.0.0.1' AND EMAIL_REMINDER_HEADER = 'Guten Tag,'")))
+                                            "AND EMAIL_FROM = 'pm@example.org' AND EMAIL_SMTP = '127.0.0.1' AND EMAIL_REMINDER_HEADER = 'Guten Tag,' " &
+                                            "AND INTERVALL_CKECK_NO_OF_FILES = " & interval)))
                 Assert.Equal(Environment.UserName, Scalar("SELECT GEAENDERTWER FROM TBPM_KONFIGURATION WHERE GUID = 1"))
             Finally
                 CloseForm(form)
                 Execute("UPDATE TBPM_KONFIGURATION SET VEKTOR_DELIMITER = ';', EMAIL_ACTIVE = 0, EMAIL_FROM = NULL, EMAIL_SMTP = NULL, " &
-                        "EMAIL_REMINDER_HEADER = NULL, GEAENDERTWER = NULL WHERE GUID = 1")
+                        "EMAIL_REMINDER_HEADER = NULL, GEAENDERTWER = NULL, INTERVALL_CKECK_NO_OF_FILES = 2 WHERE GUID = 1")
             End Try
         End Using
     End Sub

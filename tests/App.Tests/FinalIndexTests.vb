@@ -56,7 +56,7 @@ Public Class FinalIndexTests
             Dim designer As String = Nothing
             boxes.Forms = Sub(f)
                               If TypeOf f Is frmSQL_DESIGNER Then
-                                  If designer Is Nothing Then designer = CURRENT_DESIGN_TYPE & " " & CURRENT_INDEX_ID & " " & f.Controls.Find("SQL_COMMANDTextBox", True)(0).Text
+                                  designer = CURRENT_DESIGN_TYPE & " " & CURRENT_INDEX_ID & " " & f.Controls.Find("SQL_COMMANDTextBox", True)(0).Text
                                   f.BeginInvoke(New Action(AddressOf f.Close))
                               End If
                           End Sub
@@ -82,6 +82,16 @@ Public Class FinalIndexTests
                 Assert.Equal("SELECT COUNT(*) FROM TBPM_PROFILE", form.SQL_COMMANDTextBox.Text)
                 form.btnEditor.PerformClick() ' "Editor Detail"
                 Assert.Equal("FINAL_INDEX " & id & " SELECT COUNT(*) FROM TBPM_PROFILE", designer)
+
+                form.ToolStripButton2.PerformClick() ' a new one, opened in the designer straight away
+                form.TabControlFinalIndices.SelectedIndex = 1
+                form.cmbIndexe2.SelectedItem = "Titel"
+                form.cmbConnection.SelectedValue = CShort(conId)
+                form.SQL_COMMANDTextBox.Text = "SELECT 'neu'"
+                form.btnEditor.PerformClick()
+                Dim added = CInt(Scalar("SELECT GUID FROM TBPM_PROFILE_FINAL_INDEXING WHERE INDEXNAME = 'Titel'"))
+                Assert.Equal("FINAL_INDEX " & added & " SELECT 'neu'", designer)
+                Assert.Equal("SELECT COUNT(*) FROM TBPM_PROFILE", Scalar("SELECT SQL_COMMAND FROM TBPM_PROFILE_FINAL_INDEXING WHERE GUID = " & id))
             Finally
                 CloseForm(form)
                 Execute("DELETE FROM TBPM_PROFILE_FINAL_INDEXING")

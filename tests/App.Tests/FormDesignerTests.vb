@@ -57,6 +57,10 @@ Public Class FormDesignerTests
                 form.ActiveControl = form.btnsave ' leaving the list takes its value into the row
                 form.btnsave.PerformClick() ' "Änderungen Speichern"
                 Assert.Equal("Betrag", Column(name, "INDEX_NAME"))
+                form.ActiveControl = form.cmbIndex
+                form.cmbIndex.SelectedItem = "DD PM-ONLY FOR DISPLAY" ' saved at once, with "Read Only" ticked by the program
+                Assert.True(form.READ_ONLYCheckBox.Checked)
+                Assert.True(CBool(Column(name, "READ_ONLY")))
 
                 Move(form, txt, New Drawing.Point(260, 180))
                 Assert.Equal(260, CInt(Column(name, "X_LOC")))
@@ -73,6 +77,36 @@ Public Class FormDesignerTests
             Finally
                 CloseForm(form)
                 Execute("DELETE FROM TBPM_PROFILE_CONTROLS WHERE GUID > 4")
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_toolbox_item_dragged_with_the_mouse_is_added_where_it_is_released()
+        Using boxes As New MessageBoxes()
+            Dim form = Open()
+            Try
+                Dim from = form.btntextbox.PointToScreen(New Drawing.Point(20, 10))
+                Dim target = form.pnldesigner.PointToScreen(New Drawing.Point(420, 100))
+                ' a real drag on the X display: press on the toolbox's "Textbox", move to the panel, release (then
+                ' Escape ends a drag that is still running)
+                Dim drag = Process.Start(New ProcessStartInfo("xdotool", String.Format(
+                    "mousemove {0} {1} mousedown 1 sleep 0.3 mousemove {2} {1} sleep 0.2 mousemove {3} {4} sleep 0.3 mousemove {5} {6} sleep 0.3 mouseup 1 sleep 0.5 key Escape",
+                    from.X, from.Y, from.X - 20, (from.X + target.X) \ 2, (from.Y + target.Y) \ 2, target.X, target.Y)) With {.UseShellExecute = False})
+                While Not drag.HasExited
+                    Application.DoEvents()
+                End While
+                Dim until = Now.AddSeconds(1)
+                While Now < until
+                    Application.DoEvents()
+                End While
+                Dim added = CStr(Scalar("SELECT NAME FROM TBPM_PROFILE_CONTROLS WHERE GUID > 4"))
+                Assert.StartsWith("txt", added)
+                Assert.Equal(420, CInt(Column(added, "X_LOC")))
+                Assert.Equal(100, CInt(Column(added, "Y_LOC")))
+            Finally
+                Execute("DELETE FROM TBPM_PROFILE_CONTROLS WHERE GUID > 4")
+                CloseForm(form)
             End Try
         End Using
     End Sub

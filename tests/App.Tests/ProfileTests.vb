@@ -58,8 +58,11 @@ Public Class ProfileTests
                     designer.ActiveControl = designer.DESCRIPTIONTextBox
                     designer.DESCRIPTIONTextBox.Text = "geändert"
                     designer.ActiveControl = designer.TITLETextBox
+                    designer.TITLETextBox.Text = "Neuer Titel" ' typed and saved straight away: the toolbar button takes no focus
                     designer.VWPM_PROFILE_USERBindingNavigatorSaveItem.PerformClick()
                     Assert.Equal("geändert", Scalar("SELECT DESCRIPTION FROM TBPM_PROFILE WHERE GUID = " & id))
+                    Assert.Equal("Neuer Titel", Scalar("SELECT TITLE FROM TBPM_PROFILE WHERE GUID = " & id))
+                    Assert.True(Screen.PrimaryScreen.Bounds.Contains(designer.Bounds)) ' the run's screen holds the console
                     Assert.Equal("Testprofil", Scalar("SELECT DESCRIPTION FROM TBPM_PROFILE WHERE GUID = 1"))
                 Finally
                     CloseForm(designer)
@@ -135,8 +138,10 @@ Public Class ProfileTests
             Using boxes As New MessageBoxes()
                 Dim designer = Open()
                 Try
+                    designer.tabctrl_Profilkonfig.SelectedIndex = 1 ' the final indices' tab stays open
                     designer.tsbtnProfilkopieren.PerformClick()
                     Assert.True(boxes.Shown("Das Profil Pruefung wurde erfolgreich kopiert!"))
+                    Assert.False(boxes.Shown("Fehler bei Refresh_Final_indexe"))
                     copy = CInt(Scalar("SELECT GUID FROM TBPM_PROFILE WHERE NAME = 'KOPIE_VON_Pruefung'"))
                     Assert.Equal("Belege pruefen_COPY", Scalar("SELECT TITLE FROM TBPM_PROFILE WHERE GUID = " & copy))
                     Assert.False(CBool(Scalar("SELECT ACTIVE FROM TBPM_PROFILE WHERE GUID = " & copy)))
@@ -144,13 +149,18 @@ Public Class ProfileTests
                     Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM TBPM_PROFILE_CONTROLS WHERE PROFIL_ID = " & copy & " AND NAME = 'cmb1' AND INDEX_NAME = 'Kategorie'")))
                     Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM TBPM_PROFILE_FINAL_INDEXING WHERE PROFIL_ID = " & copy & " AND INDEXNAME = 'Erledigt'")))
                     Assert.Equal(2, designer.TBPM_PROFILEBindingSource.Count)
+                    ' the tab shows the final indices of the profile now shown
+                    Assert.Equal(1, designer.TBPM_PROFILE_FINAL_INDEXINGBindingSource.Count)
+                    Assert.Equal(Scalar("SELECT GUID FROM TBPM_PROFILE_FINAL_INDEXING WHERE PROFIL_ID = " & designer.PROFILGUIDTextBox.Text),
+                                 CType(designer.TBPM_PROFILE_FINAL_INDEXINGBindingSource.Current, DataRowView)("GUID"))
                 Finally
                     CloseForm(designer)
                 End Try
             End Using
         Finally
             Execute("DELETE FROM TBPM_PROFILE_FINAL_INDEXING WHERE PROFIL_ID = 1")
-            If copy > 0 Then RemoveProfile(copy)
+            Dim made = Scalar("SELECT GUID FROM TBPM_PROFILE WHERE NAME = 'KOPIE_VON_Pruefung'")
+            If made IsNot Nothing Then RemoveProfile(CInt(made))
         End Try
     End Sub
 

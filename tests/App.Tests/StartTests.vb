@@ -3,7 +3,7 @@ Public Class StartTests
     <Fact>
     Public Sub A_configured_user_reaches_the_profile_list_with_the_pending_file_count()
         Execute("UPDATE TBPM_PROFILE_FILES SET EDIT = 0, IN_WORK = 0, ACTIVE = 1")
-        Using boxes As New MessageBoxes()
+        Using boxes As New MessageBoxes(), ending As New EndingProcesses() ' the splash passes over processes that end while it lists them
             Dim main = StartProgram()
             Try
                 Assert.Equal(1, main.ListViewProfile.Items.Count)

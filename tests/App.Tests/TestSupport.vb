@@ -151,3 +151,29 @@ Public NotInheritable Class MessageBoxes
         If Errors.Count > 0 Then Throw New InvalidOperationException("The program failed: " & Errors(0).Message, Errors(0))
     End Sub
 End Class
+
+''' <summary>
+''' Starts a short-lived process every few milliseconds until disposed, so that processes end while the program lists
+''' them (under Mono a process's name is read only when asked for).
+''' </summary>
+Public NotInheritable Class EndingProcesses
+    Implements IDisposable
+    Private ReadOnly starter As Thread
+    Private stopping As Boolean
+
+    Public Sub New()
+        starter = New Thread(Sub()
+                                 While Not stopping
+                                     Process.Start(New ProcessStartInfo("sleep", "0.02") With {.UseShellExecute = False}).Dispose()
+                                     Thread.Sleep(2)
+                                 End While
+                             End Sub) With {.IsBackground = True}
+        starter.Start()
+        Thread.Sleep(100)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        stopping = True
+        starter.Join()
+    End Sub
+End Class
