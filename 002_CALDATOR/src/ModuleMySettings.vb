@@ -58,7 +58,7 @@ Module ModuleMySettings
                         ' is written exactly as "Password=", which is the form the builder
                         ' itself produces.
                         If sqlBuilder.ConnectionString.Contains("Password=") Then
-                            Dim Cipher As New ClassEncryption("CHANGE_ME_ENCRYPTION_KEY")
+                            Dim Cipher As New ClassEncryption("<ENCRYPTION_KEY>") ' the key frmKonfig encrypts with
                             Dim decrypted As String
                             Try
                                 decrypted = Cipher.DecryptData(sqlBuilder.Password)

@@ -2,7 +2,9 @@
 // A TDS listener on 127.0.0.1 that Mono's System.Data.SqlClient connects to; SQLite
 // (Microsoft.Data.Sqlite) executes the SQL after the T-SQL the project uses is rewritten.
 // Usage: dotnet SqlServerStandIn.dll --db <file.sqlite> --schema <file.sql> [--data <file.sql>] [--port 1433]
-// A database file that does not exist is created from the schema (then --data is loaded into it).
+//        [--user sa] [--password <text>]
+// A database file that does not exist is created from the schema (then --data is loaded into it). A login with
+// another user or password is refused, as SQL Server does.
 using System;
 using System.Collections.Concurrent;
 using System.Collections.Generic;
@@ -20,7 +22,7 @@ namespace SqlServerStandIn
     {
         static int Main(string[] args)
         {
-            int port = 1433; string db = null, schema = null, data = null;
+            int port = 1433; string db = null, schema = null, data = null, user = "sa", password = "";
             for (int i = 0; i + 1 < args.Length; i += 2)
             {
                 switch (args[i])
@@ -29,12 +31,14 @@ namespace SqlServerStandIn
                     case "--db": db = args[i + 1]; break;
                     case "--schema": schema = args[i + 1]; break;
                     case "--data": data = args[i + 1]; break;
+                    case "--user": user = args[i + 1]; break;
+                    case "--password": password = args[i + 1]; break;
                     default: Console.Error.WriteLine("unknown argument " + args[i]); return 2;
                 }
             }
             if (db == null || (!File.Exists(db) && schema == null))
             {
-                Console.Error.WriteLine("usage: SqlServerStandIn --db <file.sqlite> --schema <file.sql> [--data <file.sql>] [--port N]");
+                Console.Error.WriteLine("usage: SqlServerStandIn --db <file.sqlite> --schema <file.sql> [--data <file.sql>] [--port N] [--user U] [--password P]");
                 return 2;
             }
             Encoding.RegisterProvider(CodePagesEncodingProvider.Instance);
@@ -55,7 +59,7 @@ namespace SqlServerStandIn
             while (true)
             {
                 var client = listener.AcceptTcpClient();
-                new Thread(() => new TdsSession(client, store).Run()) { IsBackground = true }.Start();
+                new Thread(() => new TdsSession(client, store, user, password).Run()) { IsBackground = true }.Start();
             }
         }
     }

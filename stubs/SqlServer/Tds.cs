@@ -17,10 +17,14 @@ namespace SqlServerStandIn
         static readonly byte[] Collation = { 0x09, 0x04, 0xD0, 0x00, 0x34 };
 
         readonly TcpClient client; readonly Stream net; readonly Store store;
-        Executor ex; int packetSize = 4096; byte packetId;
+        readonly string user, password;
+        Executor ex; int packetSize = 4096; byte packetId; bool refused;
         readonly Encoding ansi = Encoding.GetEncoding(1252);
 
-        public TdsSession(TcpClient c, Store s) { client = c; net = c.GetStream(); store = s; }
+        public TdsSession(TcpClient c, Store s, string user, string password)
+        {
+            client = c; net = c.GetStream(); store = s; this.user = user; this.password = password;
+        }
 
         public void Run()
         {
@@ -38,7 +42,7 @@ namespace SqlServerStandIn
                         switch (type)
                         {
                             case PRELOGIN: Send(PreloginReply()); break;
-                            case LOGIN7: Send(Login(msg)); break;
+                            case LOGIN7: Send(Login(msg)); if (refused) return; break;
                             case SQLBATCH: Send(Batch(msg)); break;
                             case RPC: Send(Rpc(msg)); break;
                             case TM: Send(TransactionRequest(msg)); break;
@@ -109,6 +113,15 @@ namespace SqlServerStandIn
             int dbOff = BitConverter.ToUInt16(m, 68), dbLen = BitConverter.ToUInt16(m, 70);
             string db = dbLen > 0 ? Encoding.Unicode.GetString(m, dbOff, dbLen * 2) : store.DatabaseName;
             var w = new Tokens();
+            string login = LoginField(m, 40, false);
+            if (login != user || LoginField(m, 44, true) != password)
+            {
+                // as SQL Server refuses a login: error 18456, then the session ends
+                refused = true;
+                Error(w, new SqlError(18456, "Login failed for user '" + login + "'."));
+                w.Done(0xFD, DONE_ERROR, 0, 0);
+                return w;
+            }
             w.EnvString(1, db, "master");
             w.EnvBytes(7, Collation, new byte[0]);
             var ack = new Tokens();
@@ -117,6 +130,18 @@ namespace SqlServerStandIn
             w.EnvString(4, packetSize.ToString(), packetSize.ToString());
             w.Done(0xFD, 0, 0, 0);
             return w;
+        }
+
+        /// <summary>A text of LOGIN7 whose offset and length (in characters) stand at pos; the password's bytes come
+        /// scrambled as the protocol does it (each byte's halves swapped, then XOR 0xA5) and are unscrambled.</summary>
+        static string LoginField(byte[] m, int pos, bool scrambled)
+        {
+            int off = BitConverter.ToUInt16(m, pos), len = BitConverter.ToUInt16(m, pos + 2) * 2;
+            var b = new byte[len];
+            Buffer.BlockCopy(m, off, b, 0, len);
+            if (scrambled)
+                for (int i = 0; i < len; i++) { int x = b[i] ^ 0xA5; b[i] = (byte)((x << 4 | x >> 4) & 0xFF); }
+            return Encoding.Unicode.GetString(b);
         }
 
         static int SkipAllHeaders(byte[] m) => m.Length >= 4 ? BitConverter.ToInt32(m, 0) : 0;

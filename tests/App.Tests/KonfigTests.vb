@@ -57,6 +57,9 @@ Public Class KonfigTests
                 Assert.StartsWith(plain, saved)
                 Assert.NotEqual(plain & "caldator;", saved)
                 Assert.Equal(plain & "XXXXX;", k.txtActualConnection.Text)
+                ModuleMySettings.Settings_Load() ' as at the next start: the password is decrypted and the login works
+                Assert.Equal(plain & "caldator;", MyConnectionString)
+                Assert.True(ClassDatabase.Init())
             Finally
                 CloseForm(k)
                 UseStandIn()
@@ -65,7 +68,7 @@ Public Class KonfigTests
     End Sub
 
     <Fact>
-    Public Sub A_wrong_server_shows_the_connection_error_and_keeps_the_settings()
+    Public Sub A_wrong_password_shows_the_connection_error_and_keeps_the_settings()
         Using boxes As New MessageBoxes()
             UseStandIn()
             Dim k As New frmKonfig()
@@ -73,9 +76,9 @@ Public Class KonfigTests
                 k.Show()
                 Application.DoEvents()
                 k.TabControl1.SelectedIndex = 1 ' "Datenbankverbindung"
-                k.txtServer.Text = "127.0.0.1,1" ' nothing listens there
+                k.txtServer.Text = "127.0.0.1," & Environment.GetEnvironmentVariable("SQL_PORT")
                 k.txtUser.Text = "sa"
-                k.txtPasswort.Text = "caldator"
+                k.txtPasswort.Text = "falsch" ' the server refuses the login
                 k.cmbDatenbank.Text = "CALDATOR"
                 k.BtnConnect.PerformClick()
                 Assert.True(boxes.Shown("Fehler beim Verbindungsaufbau"))
@@ -152,7 +155,11 @@ Public Class KonfigTests
                 k.TabControl1.SelectedIndex = 2 ' "Weiteres"
                 k.Button1.PerformClick()
                 Assert.True(boxes.Shown("Culture-Name: " & Globalization.CultureInfo.CurrentCulture.Name))
-                k.Button2.PerformClick()
+                Using New EndingProcesses() ' processes that end while they are listed are passed over
+                    For i = 1 To 3
+                        k.Button2.PerformClick()
+                    Next
+                End Using
                 Assert.True(boxes.Shown("Liste der Processnames: " & vbNewLine))
                 Assert.True(boxes.Shown(Process.GetCurrentProcess().ProcessName & vbNewLine))
             Finally
