@@ -33,15 +33,19 @@ Public Class KonfigTests
         Return False
     End Function
 
+    ''' <summary>The settings window as the main window opens it, on the given tab (1 "Datenbankverbindung", 2 "Weiteres").</summary>
+    Private Shared Function Open(tab As Integer) As frmKonfig
+        Dim k = ShowForm(Of frmKonfig)()
+        k.TabControl1.SelectedIndex = tab
+        Application.DoEvents()
+        Return k
+    End Function
+
     <Fact>
     Public Sub The_connection_is_tested_and_saved_with_the_password_encrypted()
         Using boxes As New MessageBoxes()
-            UseStandIn()
-            Dim k As New frmKonfig()
+            Dim k = Open(1)
             Try
-                k.Show()
-                Application.DoEvents()
-                k.TabControl1.SelectedIndex = 1 ' "Datenbankverbindung"
                 k.txtServer.Text = "127.0.0.1," & Environment.GetEnvironmentVariable("SQL_PORT")
                 k.txtUser.Text = "sa"
                 k.txtPasswort.Text = "caldator"
@@ -70,12 +74,8 @@ Public Class KonfigTests
     <Fact>
     Public Sub A_wrong_password_shows_the_connection_error_and_keeps_the_settings()
         Using boxes As New MessageBoxes()
-            UseStandIn()
-            Dim k As New frmKonfig()
+            Dim k = Open(1)
             Try
-                k.Show()
-                Application.DoEvents()
-                k.TabControl1.SelectedIndex = 1 ' "Datenbankverbindung"
                 k.txtServer.Text = "127.0.0.1," & Environment.GetEnvironmentVariable("SQL_PORT")
                 k.txtUser.Text = "sa"
                 k.txtPasswort.Text = "falsch" ' the server refuses the login
@@ -94,11 +94,8 @@ Public Class KonfigTests
     <Fact>
     Public Sub Viewer_choices_are_saved_to_the_settings_file()
         Using boxes As New MessageBoxes()
-            UseStandIn()
-            Dim k As New frmKonfig()
+            Dim k = Open(0)
             Try
-                k.Show()
-                Application.DoEvents()
                 Assert.True(k.rbwddocview.Checked)
                 Assert.True(k.rbPDF_internal.Checked)
                 k.rbSystem.PerformClick()
@@ -124,12 +121,8 @@ Public Class KonfigTests
     <Fact>
     Public Sub Reminder_interval_and_Log_Errors_only_are_kept()
         Using boxes As New MessageBoxes()
-            UseStandIn()
-            Dim k As New frmKonfig()
+            Dim k = Open(2)
             Try
-                k.Show()
-                Application.DoEvents()
-                k.TabControl1.SelectedIndex = 2 ' "Weiteres"
                 Assert.Equal("5", k.txtIntervall.Text)
                 k.txtIntervall.Text = "7"
                 Assert.Equal("7", Global.My.MySettings.Default.IntervallReminder)
@@ -147,12 +140,8 @@ Public Class KonfigTests
     <Fact>
     Public Sub The_support_helpers_show_culture_and_processes()
         Using boxes As New MessageBoxes()
-            UseStandIn()
-            Dim k As New frmKonfig()
+            Dim k = Open(2)
             Try
-                k.Show()
-                Application.DoEvents()
-                k.TabControl1.SelectedIndex = 2 ' "Weiteres"
                 k.Button1.PerformClick()
                 Assert.True(boxes.Shown("Culture-Name: " & Globalization.CultureInfo.CurrentCulture.Name))
                 Using New EndingProcesses() ' processes that end while they are listed are passed over
@@ -171,14 +160,10 @@ Public Class KonfigTests
     <Fact>
     Public Sub The_support_mail_sends_the_log_and_the_log_goes_on()
         Using boxes As New MessageBoxes()
-            UseStandIn()
             ClassLogger.Init("", Environment.UserName)
             ClassLogger.Add("vor der Supportmail", False)
-            Dim k As New frmKonfig()
+            Dim k = Open(2)
             Try
-                k.Show()
-                Application.DoEvents()
-                k.TabControl1.SelectedIndex = 2 ' "Weiteres"
                 k.btnLogMail.PerformClick()
                 Assert.True(boxes.Shown("Die Support-Email wurde erfolgreich versendet!"))
                 Assert.True(WaitFor(AddressOf SinkLog, "Support-Mail Process-Manager"))
@@ -198,11 +183,8 @@ Public Class KonfigTests
         Dim columns = {"EMAIL_FROM", "EMAIL_SMTP", "EMAIL_USER", "EMAIL_PW", "GEAENDERTWER"}
         Dim original = columns.Select(Function(c) Scalar("SELECT " & c & " FROM TBPM_KONFIGURATION WHERE GUID = 1")).ToArray()
         Using boxes As New MessageBoxes()
-            UseStandIn()
-            Dim designer As New frmProfileDesigner()
+            Dim designer = ShowForm(Of frmProfileDesigner)()
             Try
-                designer.Show()
-                Application.DoEvents()
                 designer.TabControl1.SelectedTab = designer.TabPage3 ' "Grundeinstellungen"
                 designer.EMAIL_ACTIVECheckBox.Checked = True
                 designer.txtemailEmpfaenger.Text = ""
