@@ -40,7 +40,7 @@ Partial Public Class frmFormDesigner
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub MovableLabel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub MovableLabel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Clear_control_Details()
             Dim label As Windows.Forms.Label = CType(sender, System.Windows.Forms.Label)
@@ -52,7 +52,7 @@ Partial Public Class frmFormDesigner
             m_Moving = True
         End If
     End Sub
-    Private Sub MovableText_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub MovableText_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Clear_control_Details()
             Dim textbox As Windows.Forms.TextBox = CType(sender, System.Windows.Forms.TextBox)
@@ -62,7 +62,7 @@ Partial Public Class frmFormDesigner
             m_Moving = True
         End If
     End Sub
-    Private Sub MovableChk_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub MovableChk_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Clear_control_Details()
             Dim textbox As Windows.Forms.CheckBox = CType(sender, System.Windows.Forms.CheckBox)
@@ -72,7 +72,7 @@ Partial Public Class frmFormDesigner
             m_Moving = True
         End If
     End Sub
-    Private Sub Movablecmb_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub Movablecmb_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Clear_control_Details()
             Dim _cmb As Windows.Forms.ComboBox = CType(sender, System.Windows.Forms.ComboBox)
@@ -82,7 +82,7 @@ Partial Public Class frmFormDesigner
             m_Moving = True
         End If
     End Sub
-    Private Sub Movabledtp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub Movabledtp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Clear_control_Details()
             Dim _cmb As Windows.Forms.DateTimePicker = CType(sender, System.Windows.Forms.DateTimePicker)
@@ -93,7 +93,7 @@ Partial Public Class frmFormDesigner
             Load_Control(0)
         End If
     End Sub
-    Private Sub MovableDGV_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub MovableDGV_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If e.Button = MouseButtons.Left And Me.Cursor = Cursors.Default Then
             Clear_control_Details()
             Dim _cmb As Windows.Forms.DataGridView = CType(sender, System.Windows.Forms.DataGridView)

@@ -428,6 +428,9 @@ Partial Public Class frmProfileDesigner
 
     Public Sub Save_Konfiguration()
         ' There is no Try here, so database errors reach the caller.
+        ' Mono's NumericUpDown misses a typed value that changed its text only once after an earlier check of
+        ' it (typed over the selection); its text set anew is read as typed
+        Dim interval As String = INTERVALL_CKECK_NO_OF_FILESNumericUpDown.Text : INTERVALL_CKECK_NO_OF_FILESNumericUpDown.Text = "" : INTERVALL_CKECK_NO_OF_FILESNumericUpDown.Text = interval
         ' Mono's EndEdit reads no bound field (.NET's does), so the fields are written first
         For Each b As Binding In Me.TBPM_KONFIGURATIONBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
         Me.TBPM_KONFIGURATIONBindingSource.EndEdit()

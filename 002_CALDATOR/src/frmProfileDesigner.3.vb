@@ -539,6 +539,7 @@ Partial Public Class frmProfileDesigner
             ' In insert mode the row is written before the designer opens, which opens that row: the grid is
             ' refilled and the new row (the highest GUID) is loaded as a click on it does.
             TBPM_PROFILE_FINAL_INDEXINGTableAdapter.CmdInsert(PROFILGUIDTextBox.Text, cmbIndexe2.Text, "SQL-Command", Environment.UserName, ConID, SQL_COMMANDTextBox.Text)
+            INSERT_ACTIVE = False
             Refresh_Final_indexe()
             TBPM_PROFILE_FINAL_INDEXINGBindingSource.Position = TBPM_PROFILE_FINAL_INDEXINGBindingSource.Find("GUID", BrilaZo.TBPM_PROFILE_FINAL_INDEXING.Compute("MAX(GUID)", ""))
             TBPM_PROFILE_FINAL_INDEXINGDataGridView_CellClick(TBPM_PROFILE_FINAL_INDEXINGDataGridView, Nothing)
@@ -556,8 +557,11 @@ Partial Public Class frmProfileDesigner
             frmSQL_DESIGNER.ShowDialog()
 
         End If
-        ' Reloads the grid after the designer closes so its changes appear.
+        ' Reloads the grid after the designer closes so its changes appear; the row stays current and
+        ' is loaded again, so a second click opens it with the designer's changes.
         Refresh_Final_indexe()
+        TBPM_PROFILE_FINAL_INDEXINGBindingSource.Position = TBPM_PROFILE_FINAL_INDEXINGBindingSource.Find("GUID", IndexID)
+        TBPM_PROFILE_FINAL_INDEXINGDataGridView_CellClick(TBPM_PROFILE_FINAL_INDEXINGDataGridView, Nothing)
 
     End Sub
 End Class

@@ -46,6 +46,33 @@ Public Class ConfigurationTests
         End Using
     End Sub
 
+    ''' <summary>Clicks into a field on the X display, selects its text and types over it, as a user does.</summary>
+    Private Shared Sub TypeAsUser(box As Control, text As String)
+        Dim at = box.PointToScreen(New Drawing.Point(10, box.Height \ 2))
+        XdoTool(String.Format("mousemove {0} {1} click 1 sleep 0.2 key End shift+Home sleep 0.2 type {2}", at.X, at.Y, text))
+    End Sub
+
+    <Fact>
+    Public Sub An_interval_typed_after_an_earlier_save_is_saved()
+        Using boxes As New MessageBoxes()
+            Dim form = Open(2)
+            Try
+                Dim save = form.btnSaveKonfig.PointToScreen(New Drawing.Point(20, 10))
+                TypeAsUser(form.INTERVALL_CKECK_NO_OF_FILESNumericUpDown, "4")
+                XdoTool("key Tab sleep 0.2 mousemove " & save.X & " " & save.Y & " click 1") ' "Speichern Grundeinstellungen"
+                Assert.Equal(4, CInt(Scalar("SELECT INTERVALL_CKECK_NO_OF_FILES FROM TBPM_KONFIGURATION WHERE GUID = 1")))
+                TypeAsUser(form.INTERVALL_CKECK_NO_OF_FILESNumericUpDown, "6")
+                TypeAsUser(form.VEKTOR_DELIMITERTextBox, "#")
+                XdoTool("mousemove " & save.X & " " & save.Y & " click 1")
+                Assert.Equal("Konfiguration wurde erfolgreich gespeichert", form.tstrpinfo.Text)
+                Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM TBPM_KONFIGURATION WHERE GUID = 1 AND VEKTOR_DELIMITER = '#' AND INTERVALL_CKECK_NO_OF_FILES = 6")))
+            Finally
+                CloseForm(form)
+                Execute("UPDATE TBPM_KONFIGURATION SET VEKTOR_DELIMITER = ';', GEAENDERTWER = NULL, INTERVALL_CKECK_NO_OF_FILES = 2 WHERE GUID = 1")
+            End Try
+        End Using
+    End Sub
+
     <Fact>
     Public Sub The_error_log_is_listed_and_cleared()
         Execute("INSERT INTO TBPM_ERROR_LOG (PROFIL_ID, ERROR_MSG, ADDED_WHO) VALUES (1, 'Index Titel fehlt', 'TEST')")

@@ -91,6 +91,10 @@ Public Class FinalIndexTests
                 form.btnEditor.PerformClick()
                 Dim added = CInt(Scalar("SELECT GUID FROM TBPM_PROFILE_FINAL_INDEXING WHERE INDEXNAME = 'Titel'"))
                 Assert.Equal("FINAL_INDEX " & added & " SELECT 'neu'", designer)
+                designer = Nothing
+                form.btnEditor.PerformClick() ' once more: that row again, inserted once
+                Assert.Equal(1, Count("INDEXNAME = 'Titel'"))
+                Assert.Equal("FINAL_INDEX " & added & " SELECT 'neu'", designer)
                 Assert.Equal("SELECT COUNT(*) FROM TBPM_PROFILE", Scalar("SELECT SQL_COMMAND FROM TBPM_PROFILE_FINAL_INDEXING WHERE GUID = " & id))
             Finally
                 CloseForm(form)

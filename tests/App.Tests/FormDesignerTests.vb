@@ -90,16 +90,9 @@ Public Class FormDesignerTests
                 Dim target = form.pnldesigner.PointToScreen(New Drawing.Point(420, 100))
                 ' a real drag on the X display: press on the toolbox's "Textbox", move to the panel, release (then
                 ' Escape ends a drag that is still running)
-                Dim drag = Process.Start(New ProcessStartInfo("xdotool", String.Format(
+                XdoTool(String.Format(
                     "mousemove {0} {1} mousedown 1 sleep 0.3 mousemove {2} {1} sleep 0.2 mousemove {3} {4} sleep 0.3 mousemove {5} {6} sleep 0.3 mouseup 1 sleep 0.5 key Escape",
-                    from.X, from.Y, from.X - 20, (from.X + target.X) \ 2, (from.Y + target.Y) \ 2, target.X, target.Y)) With {.UseShellExecute = False})
-                While Not drag.HasExited
-                    Application.DoEvents()
-                End While
-                Dim until = Now.AddSeconds(1)
-                While Now < until
-                    Application.DoEvents()
-                End While
+                    from.X, from.Y, from.X - 20, (from.X + target.X) \ 2, (from.Y + target.Y) \ 2, target.X, target.Y))
                 Dim added = CStr(Scalar("SELECT NAME FROM TBPM_PROFILE_CONTROLS WHERE GUID > 4"))
                 Assert.StartsWith("txt", added)
                 Assert.Equal(420, CInt(Column(added, "X_LOC")))
@@ -124,6 +117,21 @@ Public Class FormDesignerTests
                 Assert.Equal(140, CInt(Column(dgv.Name, "Y_LOC")))
             Finally
                 Execute("DELETE FROM TBPM_PROFILE_CONTROLS WHERE GUID > 4")
+                CloseForm(form)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_press_on_the_window_s_free_area_selects_nothing()
+        Using boxes As New MessageBoxes()
+            Dim form = Open()
+            Try
+                Dim shown = form.NAMETextBox.Text
+                Raise(form, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                Assert.True(form.Visible)
+                Assert.Equal(shown, form.NAMETextBox.Text)
+            Finally
                 CloseForm(form)
             End Try
         End Using

@@ -56,6 +56,19 @@ Public Module TestSupport
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Runs xdotool (mouse and keys of a user on the X display) while the windows go on, then lets them
+    ''' take what it sent.</summary>
+    Public Sub XdoTool(arguments As String)
+        Dim user = Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False})
+        While Not user.HasExited
+            Application.DoEvents()
+        End While
+        Dim until = Now.AddSeconds(1)
+        While Now < until
+            Application.DoEvents()
+        End While
+    End Sub
+
     ''' <summary>Closes a form as the user does and lets its closing run to the end.</summary>
     Public Sub CloseForm(form As Form)
         form.Close()
