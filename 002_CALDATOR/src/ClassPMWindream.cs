@@ -30,9 +30,9 @@ namespace CALDATOR
         private const int WMObjectVariableValueTypeTime = 9;
         private const int WMObjectVariableValueTypeVariant = 10;
         /// <summary>
-        /// The type codes below are matched as whole values by the switch in RunIndexing, not
-        /// masked. A code carrying extra flag bits therefore reaches only a case that lists that
-        /// exact number.
+        /// The type codes below are matched as whole values by the switch in RunIndexing once the
+        /// default-value flag is cleared. A code carrying other flag bits therefore reaches only a
+        /// case that lists that exact number.
         /// </summary>
         private const int WMObjectVariableValueTypeMask = 0xFFF;
         private const int WMObjectVariableValueFlagMask = unchecked((int)0xFFFFF000);
@@ -174,6 +174,7 @@ namespace CALDATOR
 
                                 object myvalue = aValues[x];
                                 bool have_Vectorfield = false;
+                                vType = Conversions.ToInteger(vType) & ~WMObjectVariableValueTypeDefaultValue;
                                 switch (Conversions.ToInteger(vType))
                                 {
                                     case WMObjectVariableValueTypeString:
@@ -572,8 +573,8 @@ namespace CALDATOR
                         {
                             object myvalue = null;
                             if (!ModuleMySettings.LogErrorsOnly) ClassLogger.Add(">> Typ des windream-Indexes: " + vType.ToString(), true);
-                            // Only a boolean index receives _state. For any other type myvalue
-                            // stays null.
+                            // Only a boolean index receives _state. For any other type the
+                            // document is unlocked and nothing is written.
                             switch (Conversions.ToInteger(vType))
                             {
                                 case WMObjectVariableValueTypeBoolean:
@@ -581,7 +582,8 @@ namespace CALDATOR
                                     break;
                                 default:
                                     ClassLogger.Add(">> Typ des windream-Indexes ist nicht BOOLEAN also Abbruch:", true);
-                                    break;
+                                    oDocument.unlock();
+                                    return;
                             }
                             oDocument.SetVariableValue(Indexname, myvalue);
                             if (!ModuleMySettings.LogErrorsOnly) ClassLogger.Add(">> Index '" + Indexname + "' wurde gesetzt", true);
