@@ -141,6 +141,7 @@ Public Class ClassPMWindream
                             If LogErrorsOnly = False Then ClassLogger.Add(" ### Indexierung von Index: " & Indexname & " ####", False)
                             Dim Value = aValues(count)
                             Dim dontindex As Boolean = False
+                            vType = vType And Not WMObjectVariableValueTypeDefaultValue
                             Select Case vType
                                 Case WMObjectVariableValueTypeString
                                     If LogErrorsOnly = False Then ClassLogger.Add(" >> Typ des windream-Indexes: WMObjectVariableValueTypeString", False)
@@ -242,9 +243,9 @@ Public Class ClassPMWindream
                                     If LogErrorsOnly = False Then ClassLogger.Add(" >> Typ des windream-Indexes: 36865 Vektor alphanumerisch", False)
                                     dontindex = True
 
-                                ' Type values are matched exactly, so a type carrying any flag bit
-                                ' not listed above ends here and the index is written with an
-                                ' empty string.
+                                ' Type values are matched exactly once the default-value flag is
+                                ' cleared, so a type carrying any other flag bit not listed above
+                                ' ends here and the index is written with an empty string.
                                 Case Else
                                     If LogErrorsOnly = False Then ClassLogger.Add(" >> Typ des windream-Indexes konnte nicht bestimmt werden!", False)
                                     If LogErrorsOnly = False Then ClassLogger.Add(" >> Versuch des Auslesens (vType): " & vType)
@@ -446,6 +447,8 @@ Public Class ClassPMWindream
                                 newvalue = convertValue
                             Case Else
                                 ClassLogger.Add(">> Typ des windream-Indexes ist nicht BOOLEAN also Abbruch:", True)
+                                oDocument.unlock()
+                                Exit Sub
                         End Select
 
                         oDocument.SetVariableValue(Indexname, newvalue)

@@ -37,6 +37,12 @@ Public Class DmsTests
     End Sub
 
     <Fact>
+    Public Sub A_value_for_an_index_with_a_default_value_is_written()
+        Assert.True(CBool(dms.RunIndexing(Document(), {"Notiz"}, {"eilig"})))
+        Assert.Equal("eilig", Document().GetVariableValue("Notiz"))
+    End Sub
+
+    <Fact>
     Public Sub Text_in_a_number_index_is_refused_and_nothing_is_written()
         frmValidator.idxerr_message = ""
         Assert.False(CBool(dms.RunIndexing(Document(), {"Betrag"}, {"zwölf"})))
