@@ -1,5 +1,4 @@
-' The admin console from the main window, with the optional admin login, and the change of the admin password:
-' jobs J16, J17.
+' The admin console from the main window, with the optional admin login, and the change of the admin password.
 Imports System.Text
 
 Public Class AdminConsoleTests

@@ -1,5 +1,5 @@
-' The admin console's global configuration, tab "Grundeinstellungen" (J29, without the mail test), and its error
-' log, tab "Log" (J30).
+' The admin console's global configuration, tab "Grundeinstellungen" (without the mail test), and its error log,
+' tab "Log".
 Public Class ConfigurationTests
     Private Shared Function Open(tab As Integer) As frmProfileDesigner
         Dim form = ShowForm(Of frmProfileDesigner)()

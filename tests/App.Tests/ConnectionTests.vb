@@ -1,4 +1,4 @@
-' The connections to outside databases (frmConnection, TBPM_CONNECTION): job J31, with the Oracle stand-in.
+' The connections to outside databases (frmConnection, TBPM_CONNECTION), with the Oracle stand-in.
 Imports System.IO
 
 Public Class ConnectionTests

@@ -1,5 +1,5 @@
 ' The admin console's final indices (tab "Aktionen nach erfolgreicher Indexierung"): fixed values and vector
-' values (J24), SQL-driven values and their SQL designer (J25).
+' values, SQL-driven values and their SQL designer.
 Public Class FinalIndexTests
     ''' <summary>Opens the admin console as the program does and shows the profile's final indices.</summary>
     Friend Shared Function Open() As frmProfileDesigner

@@ -1,5 +1,5 @@
-' The form designer (frmFormDesigner) of the profile's validation form: jobs J33 (controls), J34 (a control's
-' SQL list) and J35 (a table column, frmControl_Detail).
+' The form designer (frmFormDesigner) of the profile's validation form: its controls, a control's SQL
+' list and a table column (frmControl_Detail).
 Imports System.Reflection
 
 Public Class FormDesignerTests

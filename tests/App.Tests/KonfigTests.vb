@@ -1,6 +1,6 @@
-' The basic settings (frmKonfig): database connection (J11), viewers (J12), reminder interval and log level (J13),
-' support helpers (J14) and the support mail (J15); and the admin console's e-mail test (J29, mail part). Mails go
-' to the SMTP sink that test.sh starts on 127.0.0.1:25.
+' The basic settings (frmKonfig): database connection, viewers, reminder interval and log level, support helpers and
+' the support mail; and the admin console's e-mail test. Mails go to the SMTP sink that test.sh starts on
+' 127.0.0.1:25.
 Imports System.IO
 
 Public Class KonfigTests

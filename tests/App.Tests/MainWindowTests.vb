@@ -1,5 +1,5 @@
-' The main window's other jobs: the first start without settings (J2), the reminder balloon (J6), restoring from the
-' tray icon (J7), the about box (J8) and the licence dialog (J9).
+' The main window's other jobs: the first start without settings, the reminder balloon, restoring from the tray
+' icon, the about box and the licence dialog.
 Imports System.IO
 Imports System.Reflection
 
@@ -92,7 +92,7 @@ Public Class MainWindowTests
                 End While
                 Assert.True(shown())
 
-                ' J7: hidden in the tray, a click on the icon brings the window back
+                ' hidden in the tray, a click on the icon brings the window back
                 main.Visible = False
                 Raise(main.NotifyIcon1, "OnClick", EventArgs.Empty)
                 Assert.True(main.Visible)

@@ -1,5 +1,5 @@
 ' The profiles of the admin console (frmProfileDesigner): browse, edit and save, the licence-bound new profile, the
-' test of the DMS search file, copy, delete, removing queued files and opening the form designer: jobs J18-J23.
+' test of the DMS search file, copy, delete, removing queued files and opening the form designer.
 Imports System.Data.SqlClient
 Imports System.IO
 

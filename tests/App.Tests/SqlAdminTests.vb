@@ -1,4 +1,4 @@
-' SQL-Admin (frmSQL_Admin): ad-hoc SQL on the program's database, job J32.
+' SQL-Admin (frmSQL_Admin): ad-hoc SQL on the program's database.
 Public Class SqlAdminTests
     Private Shared Function Open() As frmSQL_Admin
         Return ShowForm(Of frmSQL_Admin)() ' the admin console opens it with ShowDialog

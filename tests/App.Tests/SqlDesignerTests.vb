@@ -1,5 +1,5 @@
 ' The SQL designer (frmSQL_DESIGNER): placeholders, "Teste SQL-Command" on SQL Server and Oracle connections and
-' saving a final index's SQL, job J36 (its INPUT_INDEX mode runs in FormDesignerTests, through the SQL list).
+' saving a final index's SQL (its INPUT_INDEX mode runs in FormDesignerTests, through the SQL list).
 Imports System.IO
 Imports Oracle.ManagedDataAccess.Client
 

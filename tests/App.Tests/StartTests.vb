@@ -1,4 +1,4 @@
-' The start of the program (splash with its steps, main window), its profile list and quitting: jobs J1, J3, J37.
+' The start of the program (splash with its steps, main window), its profile list and quitting.
 Public Class StartTests
     <Fact>
     Public Sub A_configured_user_reaches_the_profile_list_with_the_pending_file_count()

@@ -1,5 +1,5 @@
-' The admin console's tab "Profilzuordnung und Userverwaltung": users assigned to profiles (J26), users managed
-' (J27) and users added from a directory group through the directory stand-in's demo data, directory.xml (J28).
+' The admin console's tab "Profilzuordnung und Userverwaltung": users assigned to profiles, users managed
+' and users added from a directory group through the directory stand-in's demo data, directory.xml.
 Public Class UserTests
     Private Shared Function Open() As frmProfileDesigner
         Dim form = ShowForm(Of frmProfileDesigner)()

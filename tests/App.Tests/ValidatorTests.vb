@@ -1,4 +1,4 @@
-' The validator (jobs J4, J5): frmMain opens it for the chosen profile; it shows the profile's queued documents one
+' The validator: frmMain opens it for the chosen profile; it shows the profile's queued documents one
 ' at a time and writes the inputs to the DMS. Each test queues its own copies of the test document for profile 1
 ' ('Pruefung': txt1 Titel mandatory, txt2 Betrag, cmb1 Kategorie; vector index PM-Vektor, log index PM-Log), keeps
 ' the other queued files from it (in work for someone else) and puts everything back afterwards.
