@@ -3,7 +3,7 @@ namespace BrabeVik
     using System.Runtime.InteropServices;
 
     // Event interfaces of the 13 event sources, with the IIDs that the providers' Init() asks the
-    // connection point container for (Interop.BrabeVik.cs). The sink helpers implement them with
+    // connection point container for (EventSinkHelpers.cs). The sink helpers implement them with
     // no members, so no event of these sources is declared, and the _Event interfaces declare no
     // add/remove pairs. Each provider's other part holds only the Finalize that Dispose() calls:
     // with no add/remove, no sink is ever advised, so there is nothing to tear down.
