@@ -1,5 +1,3 @@
-Imports System.Runtime.CompilerServices
-
 Namespace CALDATOR
 Partial Public Class frmValidator
     Inherits System.Windows.Forms.Form
@@ -156,8 +154,7 @@ Partial Public Class frmValidator
         neuTablle.AlternatingRowsDefaultCellStyle.BackColor = System.Drawing.Color.Aqua
 
         Dim GUID As Integer? = TBPM_PROFILE_CONTROLSTableAdapter.cmdGetGUID(CURRENT_ProfilGUID, tableName)
-        Dim argExpr1 As Boolean? = GUID > 0
-        If argExpr1 = True Then
+        If GUID > 0 Then
             TBPM_CONTROL_TABLETableAdapter.Fill(BrilaZo.TBPM_CONTROL_TABLE, GUID.Value)
             Dim awControlTable As DataTable = BrilaZo.TBPM_CONTROL_TABLE
             If awControlTable.Rows.Count > 0 Then
@@ -199,13 +196,12 @@ Partial Public Class frmValidator
     Public Sub Clear_all_Input()
         For Each crlitem As System.Windows.Forms.Control In Me.pnldesigner.Controls
             Dim typeinfo As String = crlitem.GetType().ToString()
-            Dim argexpr As String = typeinfo
-            If argexpr = "System.Windows.Forms.TextBox" Then
+            If typeinfo = "System.Windows.Forms.TextBox" Then
                 crlitem.Text = ""
-            ElseIf argexpr = "System.Windows.Forms.ComboBox" Then
+            ElseIf typeinfo = "System.Windows.Forms.ComboBox" Then
                 Dim crlcmb = CType(crlitem, System.Windows.Forms.ComboBox)
                 crlcmb.SelectedIndex = -1
-            ElseIf argexpr = "System.Windows.Forms.DataGridView" Then
+            ElseIf typeinfo = "System.Windows.Forms.DataGridView" Then
                 Dim crltbl = CType(crlitem, System.Windows.Forms.DataGridView)
                 If crltbl.Rows.Count > 0 Then crltbl.Rows.Clear()
             End If
@@ -240,7 +236,7 @@ Partial Public Class frmValidator
                         "WHERE PROFIL_ID = {0} AND " &
                         "SQL_UEBERPRUEFUNG LIKE '%{1}%'", CURRENT_ProfilGUID, tbx.Name.Replace("'", "''"))
 
-                    Dim awResultTable As DataTable = CType(ClassDatabase.Return_Datatable(strMethod), DataTable)
+                    Dim awResultTable As DataTable = ClassDatabase.Return_Datatable(strMethod)
 
                     If Not IsNothing(awResultTable) AndAlso awResultTable.Rows.Count > 0 Then
                         For Each resRow As DataRow In awResultTable.Rows
@@ -282,14 +278,13 @@ Partial Public Class frmValidator
                                     Next
 
                                     ' ermittle Resultat
-                                    Dim awDTResults As DataTable = CType(ClassDatabase.Return_Datatable_CS(CStr(strCurrentMethod), CInt(resRow(1))), DataTable)
+                                    Dim awDTResults As DataTable = ClassDatabase.Return_Datatable_CS(CStr(strCurrentMethod), CInt(resRow(1)))
                                     If awDTResults.Rows.Count >= 1 Then
                                         For Each erow As DataRow In awDTResults.Rows
-                                            Dim argRes As Object = erow(0)
-                                            Dim argvon As Object = argRes
-                                            If Not IsNothing(RuntimeHelpers.GetObjectValue(argvon)) Then
+                                            Dim result As Object = erow(0)
+                                            If Not IsNothing(result) Then
                                                 ' Ergebniswert in das Zielfeld übernehmen
-                                                pnldesigner.Controls(strZielFeld).Text = argRes.ToString()
+                                                pnldesigner.Controls(strZielFeld).Text = result.ToString()
                                                 Exit For
                                             Else
                                                 pnldesigner.Controls(strZielFeld).Text = "RESULT = NOTHING"
@@ -330,7 +325,7 @@ Partial Public Class frmValidator
                 "WHERE PROFIL_ID = {0} AND " &
                 "SQL_UEBERPRUEFUNG LIKE '%{1}%'", CURRENT_ProfilGUID, dgv.Name.Replace("'", "''"))
 
-            Dim awResultTable As DataTable = CType(ClassDatabase.Return_Datatable(strMethod), DataTable)
+            Dim awResultTable As DataTable = ClassDatabase.Return_Datatable(strMethod)
 
             If Not IsNothing(awResultTable) AndAlso awResultTable.Rows.Count > 0 Then
                 For Each resRow As DataRow In awResultTable.Rows
@@ -348,14 +343,13 @@ Partial Public Class frmValidator
                             strCurrentMethod = strCurrentMethod.ToString().Replace(dgv.Name, strRow2.Replace("'", "''"))
 
                             ' ermittle Resultat
-                            Dim awDTResults As DataTable = CType(ClassDatabase.Return_Datatable_CS(CStr(strCurrentMethod), CInt(resRow(1))), DataTable)
+                            Dim awDTResults As DataTable = ClassDatabase.Return_Datatable_CS(CStr(strCurrentMethod), CInt(resRow(1)))
                             If awDTResults.Rows.Count >= 1 Then
                                 For Each erow As DataRow In awDTResults.Rows
-                                    Dim argRes As Object = erow(0)
-                                    Dim argvon As Object = argRes
-                                    If Not IsNothing(RuntimeHelpers.GetObjectValue(argvon)) Then
+                                    Dim result As Object = erow(0)
+                                    If Not IsNothing(result) Then
                                         ' Ergebniswert in das Zielfeld übernehmen
-                                        pnldesigner.Controls(strZielFeld).Text = argRes.ToString()
+                                        pnldesigner.Controls(strZielFeld).Text = result.ToString()
                                         Exit For
                                     Else
                                         pnldesigner.Controls(strZielFeld).Text = "RESULT = NOTHING"
@@ -404,9 +398,9 @@ Partial Public Class frmValidator
             Dim awResultTable As DataTable = BrilaZo.VWPM_CONTROL_INDEX
             For Each awRow As DataRow In awResultTable.Rows
                 If CBool(awRow("PROFIL_ID") = CURRENT_ProfilGUID And awRow("CTRL_NAME") = control.Name) Then
-                    Dim strMethod As Object = RuntimeHelpers.GetObjectValue(awRow("SQL_UEBERPRUEFUNG"))
+                    Dim strMethod As Object = awRow("SQL_UEBERPRUEFUNG")
                     ' Check if a Method is configured
-                    If IsDBNull(RuntimeHelpers.GetObjectValue(strMethod)) Then
+                    If IsDBNull(strMethod) Then
                         If Not LogErrorsOnly Then ClassLogger.Add($" >> SQL Check is not configured!")
                         CheckValueExists_ = True
                         Exit For

@@ -1,5 +1,3 @@
-Imports System.Runtime.CompilerServices
-
 Namespace CALDATOR
 Partial Public Class frmValidator
     Inherits System.Windows.Forms.Form
@@ -84,9 +82,9 @@ Partial Public Class frmValidator
         Try
             Dim strVKTWert As String = VKTBezeichner.Replace("[%VKT", "")
             Dim iArray As Integer = 0
-            Dim argobj As Object = RuntimeHelpers.GetObjectValue(aktivesDokument.GetVariableValue(CStr(PROFIL_VEKTORINDEX)))
-            If argobj IsNot Nothing AndAlso argobj.GetType().ToString().Contains("System.Object") Then
-                For Each oVektorIndex As Object In CType(argobj, IEnumerable)
+            Dim vektorValues As Object = aktivesDokument.GetVariableValue(PROFIL_VEKTORINDEX)
+            If vektorValues IsNot Nothing AndAlso vektorValues.GetType().ToString().Contains("System.Object") Then
+                For Each oVektorIndex As Object In vektorValues
                     If oVektorIndex IsNot Nothing Then
                         Array.Resize(strVKTWertListe, iArray + 1)
                         strVKTWertListe(iArray) = oVektorIndex.ToString()
@@ -94,11 +92,8 @@ Partial Public Class frmValidator
                     End If
                 Next
 
-                Dim argobj2 As IEnumerable(Of String) = System.Linq.Enumerable.Reverse(strVKTWertListe)
-                For Each strVektorIndex As String In argobj2
-                    Dim sVektorIndex As String = strVektorIndex
-                    Dim StrVktPart As String = sVektorIndex.ToString()
-                    Dim strVktPartWert() As String = Split(StrVktPart, Delimiter, -1, Microsoft.VisualBasic.CompareMethod.Binary)
+                For Each strVektorIndex As String In System.Linq.Enumerable.Reverse(strVKTWertListe)
+                    Dim strVktPartWert() As String = Split(strVektorIndex, Delimiter, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                     If strVktPartWert(1).ToString().ToLower() = strVKTWert.ToLower() Then
                         RückgabeWert = strVktPartWert(2)
                         Exit For
