@@ -189,15 +189,15 @@ namespace CALDATOR
         }
 
         /// <summary>
-        /// The array has Count + 1 slots and the loop runs from 0 to Count inclusive, so for 3
-        /// types it reads items 0 to 3; any exception leads to a message box and null.
+        /// The array has Count slots and the loop runs from 0 to Count - 1, so for 3
+        /// types it reads items 0 to 2; any exception leads to a message box and null.
         /// </summary>
         public string[] GetObjecttypesAsStrings()
         {
             try
             {
-                string[] array = new string[this.oDokumentTypen.Count + 1];
-                int num = this.oDokumentTypen.Count;
+                string[] array = new string[this.oDokumentTypen.Count];
+                int num = this.oDokumentTypen.Count - 1;
                 for (int i = 0; i <= num; i++)
                 {
                     checked
