@@ -260,7 +260,8 @@ namespace CALDATOR
 		{
 			// Tag is cleared on every mouse up, including a release without a drag, so no drag
 			// info outlives the gesture.
-			this.akt_ctrl.Tag = null;
+			if (this.akt_ctrl != null)
+				this.akt_ctrl.Tag = null;
 
 			if (this.m_Moving == true)
 			{
@@ -469,6 +470,8 @@ namespace CALDATOR
 			this.Save_Control();
 		}
 
+		private bool _saveRetrying;
+
 		public void Save_Control()
 		{
 			try
@@ -516,10 +519,20 @@ namespace CALDATOR
 			}
 			catch (global::System.Exception ex)
 			{
-				// These two error texts cause a full retry by recursion; if the error repeats on
-				// every attempt the recursion does not end.
-				if ((ex.Message.ToLower().Contains("interne datatable") | ex.Message.ToLower().Contains("internal index is corrupted")))
-					this.Save_Control();
+				// These two error texts cause one full retry by recursion; if the error repeats on
+				// the retry it is reported.
+				if ((ex.Message.ToLower().Contains("interne datatable") | ex.Message.ToLower().Contains("internal index is corrupted")) & !this._saveRetrying)
+				{
+					this._saveRetrying = true;
+					try
+					{
+						this.Save_Control();
+					}
+					finally
+					{
+						this._saveRetrying = false;
+					}
+				}
 				else if (ex.Message.ToLower().Contains("geöffneter datareader"))
 					return;
 				else
