@@ -411,6 +411,8 @@ namespace CALDATOR
 
         private void ToolStripButton3_Click(object sender, global::System.EventArgs e)
         {
+            if (this.TBPM_PROFILE_FINAL_INDEXINGDataGridView.CurrentRow == null)
+                return;
             int RowIndex = this.TBPM_PROFILE_FINAL_INDEXINGDataGridView.CurrentRow.Index;
             int Guid = Conversions.ToInteger(this.TBPM_PROFILE_FINAL_INDEXINGDataGridView[0, RowIndex].Value);
             if (Guid > 0)
@@ -591,6 +593,9 @@ namespace CALDATOR
                     return;
                 }
                 TBPM_PROFILE_FINAL_INDEXINGTableAdapter.CmdInsert(Conversions.ToInteger(this.PROFILGUIDTextBox.Text), this.cmbIndexe2.Text, "SQL-Command", global::System.Environment.UserName, (checked((short)SqlConId)), this.SQL_COMMANDTextBox.Text);
+                Refresh_Final_indexe();
+                this.TBPM_PROFILE_FINAL_INDEXINGBindingSource.Position = this.TBPM_PROFILE_FINAL_INDEXINGBindingSource.Find("GUID", this.BrilaZo.TBPM_PROFILE_FINAL_INDEXING.Compute("MAX(GUID)", ""));
+                INSERT_ACTIVE = false;
             }
 
             int RowIndex = this.TBPM_PROFILE_FINAL_INDEXINGDataGridView.CurrentRow.Index;
