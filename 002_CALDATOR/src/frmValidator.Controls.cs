@@ -82,7 +82,7 @@ namespace CALDATOR
 			neuDTP.Format = DateTimePickerFormat.Short;
 			if (read_only)
 			{
-				neuDTP.Enabled = true;
+				neuDTP.Enabled = false;
 				neuDTP.TabStop = false;
 			}
 
@@ -391,7 +391,7 @@ namespace CALDATOR
 								object strCurrentMethod = resRow[2];
 
 								string strRow2;
-								strRow2 = dgv.Rows[dgv.Rows.Count - 2].Cells[0].Value.ToString();
+								strRow2 = dgv.Rows[e.RowIndex].Cells[0].Value.ToString();
 								strCurrentMethod = strCurrentMethod.ToString().Replace(dgv.Name, strRow2.Replace("'", "''"));
 
 								// ermittle Resultat
