@@ -402,11 +402,11 @@ namespace CALDATOR
                                             }
                                             if (Operators.ConditionalCompareObjectNotEqual(PROFIL_LOGINDEX, "", false))
                                             {
-                                                // The old value passed here is chkVektorValue, which
-                                                // is assigned only in the "[%VKT" branch above. The
+                                                // The old value passed here is chkOldValue, read
+                                                // from the field above, as "True"/"False". The
                                                 // new value is "1"/"0" turned back into
                                                 // "True"/"False" by ToBoolean.
-                                                CTRLidxName = Conversions.ToString(Return_LOGString(Conversions.ToBoolean(chkValues[0]).ToString(), chkVektorValue, idx_name));
+                                                CTRLidxName = Conversions.ToString(Return_LOGString(Conversions.ToBoolean(chkValues[0]).ToString(), chkOldValue.ToString(), idx_name));
                                                 Indexiere_VektorfeldPM(CTRLidxName, Conversions.ToString(PROFIL_LOGINDEX));
                                             }
                                         }
