@@ -428,6 +428,7 @@ Partial Public Class BrilaZo
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnGUID}, true))
             Me.columnGUID.AutoIncrement = true
             Me.columnGUID.AutoIncrementSeed = -1
+            Me.columnGUID.AutoIncrementStep = -1
             Me.columnGUID.AllowDBNull = false
             Me.columnGUID.ReadOnly = true
             Me.columnGUID.Unique = true
