@@ -354,7 +354,7 @@ Public Class ClassAllgemeineFunktionen
         Dim vsqlresult As String
         Try
 
-            Dim connection As New SqlClient.SqlConnection(vconnectionString)
+            Using connection As New SqlClient.SqlConnection(vconnectionString)
             connection.Open()
             Dim command As New SqlClient.SqlCommand(vsql_statement, connection)
 
@@ -377,6 +377,7 @@ Public Class ClassAllgemeineFunktionen
                 vsqlresult = command.ExecuteScalar()
                 Return (vsqlresult)
             End If
+            End Using
 
         Catch ex As Exception
             ' The message box blocks the calling thread until it is closed.
@@ -418,9 +419,9 @@ Public Class ClassAllgemeineFunktionen
         Try
             ' Oracle is reached through OleDb, so the connection string must name an OLE DB
             ' provider.
-            Dim connection As New OleDb.OleDbConnection(vconnectionString)
+            Using connection As New OleDb.OleDbConnection(vconnectionString)
             connection.Open()
-            Dim command As New OleDb.OleDbCommand(vsql_statement, connection)
+            Using command As New OleDb.OleDbCommand(vsql_statement, connection)
 
             If check = True Then
                 vsqlcount = System.Convert.ToInt32(command.ExecuteScalar())
@@ -436,6 +437,8 @@ Public Class ClassAllgemeineFunktionen
                 vsqlresult = command.ExecuteScalar()
                 Return (vsqlresult)
             End If
+            End Using
+            End Using
 
         Catch ex As Exception
             MsgBox("Unvorhergesehener Fehler bei Execute_Scalar_Oracle" & vbNewLine & "Automatischer Index (j/n): " & check.ToString & vbNewLine & "Fehler:" & vbNewLine & ex.Message, MsgBoxStyle.Critical, "Fehler bei Ausführen sql:")
