@@ -5,7 +5,7 @@ Namespace CALDATOR
 ''' Settings object for a PropertyGrid. The attributes only control grouping, descriptions and
 ''' editability in the grid. Setters store values unchecked.
 ''' </summary>
-<DefaultProperty("Controlangaben")>
+<DefaultProperty("CtrlName")>
 Public Class ClassControl_Properties
 
     Private _Bez As String
@@ -27,7 +27,7 @@ Public Class ClassControl_Properties
     <Browsable(True), _
      Category("Application"), _
      Description("Show option"), _
-     DefaultValue("True"), _
+     DefaultValue(False), _
      [ReadOnly](False), _
      Bindable(False), DesignOnly(False)>
     Public Property Show() As Boolean
@@ -47,7 +47,7 @@ Public Class ClassControl_Properties
     <Browsable(True), _
       Category("Application"), _
       Description("Enter a number"), _
-      DefaultValue("0"), _
+      DefaultValue(CShort(0)), _
       [ReadOnly](False), _
       Bindable(False), DesignOnly(False)>
     Public Property Number() As Short
