@@ -60,7 +60,7 @@ Public Class ClassDatabase
 
     Public Shared Function Return_Datatable(ByVal Select_anweisung As String, Optional ByVal userInput As Boolean = False)
         Try
-            Dim DBcon As New SqlConnection
+            Using DBcon As New SqlConnection
             DBcon.ConnectionString = SQLSERVERConnectionString
             DBcon.Open()
             Dim DBCmd As SqlCommand
@@ -71,6 +71,7 @@ Public Class ClassDatabase
             Sqladapter.Fill(dt_SQL)
             DBcon.Close()
             Return dt_SQL
+            End Using
         Catch ex As Exception
             If userInput = True Then MsgBox("Error in Return Datatable - Error-Message:" & vbNewLine & ex.Message & vbNewLine & "SQL-Command:" & vbNewLine & Select_anweisung, MsgBoxStyle.Critical)
             ClassLogger.Add("Fehler bei Return_Datatable: " & ex.Message, True)
@@ -83,7 +84,7 @@ Public Class ClassDatabase
         Try
             Dim Conn As String = Get_ConnectionString(Conn_ID)
 
-            Dim DBcon As New SqlConnection
+            Using DBcon As New SqlConnection
             DBcon.ConnectionString = Conn
             DBcon.Open()
             Dim DBCmd As SqlCommand
@@ -94,6 +95,7 @@ Public Class ClassDatabase
             Sqladapter.Fill(dt_SQL)
             DBcon.Close()
             Return dt_SQL
+            End Using
         Catch ex As Exception
             If userInput = True Then MsgBox("Error in Return_Datatable_CS - Error-Message:" & vbNewLine & ex.Message & vbNewLine & "SQL-Command:" & vbNewLine & Select_anweisung, MsgBoxStyle.Critical)
             ClassLogger.Add("Fehler bei Return_Datatable_CS: " & ex.Message, True)
@@ -104,7 +106,7 @@ Public Class ClassDatabase
 
     Public Shared Function Execute_non_Query(ByVal ExecuteCMD As String, Optional ByVal userInput As Boolean = False)
         Try
-            Dim DBcon As New SqlConnection
+            Using DBcon As New SqlConnection
             DBcon.ConnectionString = SQLSERVERConnectionString
             DBcon.Open()
             Dim DBCmd As SqlCommand
@@ -114,6 +116,7 @@ Public Class ClassDatabase
             DBCmd.Dispose()
             DBcon.Close()
             Return True
+            End Using
         Catch ex As Exception
             If userInput = True Then MsgBox("Error in Execute non query - Error-Message:" & vbNewLine & ex.Message & vbNewLine & "SQL-Command:" & vbNewLine & ExecuteCMD, MsgBoxStyle.Critical)
             ClassLogger.Add("Fehler bei Execute_non_Query: " & ex.Message, True)
@@ -125,7 +128,7 @@ Public Class ClassDatabase
     Public Shared Function Execute_Scalar(ByVal cmdscalar As String, ByVal ConString As String, Optional ByVal userInput As Boolean = False)
         Dim Result
         Try
-            Dim DBcon As New SqlConnection
+            Using DBcon As New SqlConnection
             DBcon.ConnectionString = ConString
             DBcon.Open()
             Dim DBCmd As SqlCommand
@@ -135,6 +138,7 @@ Public Class ClassDatabase
             DBCmd.Dispose()
             DBcon.Close()
             Return Result
+            End Using
         Catch ex As Exception
             If userInput = True Then MsgBox("Error in Execute Scalar - Error-Message:" & vbNewLine & ex.Message & vbNewLine & "SQL-Command:" & vbNewLine & cmdscalar, MsgBoxStyle.Critical)
             ClassLogger.Add("Fehler bei Execute_Scalar: " & ex.Message, True)
@@ -145,7 +149,7 @@ Public Class ClassDatabase
     Public Shared Function OracleExecute_Scalar(ByVal cmdscalar As String, ByVal OracleConnection As String)
         Dim Result
         Try
-            Dim DBcon As New OracleConnection
+            Using DBcon As New OracleConnection
             Dim DBCmd As New OracleCommand
             DBcon.ConnectionString = OracleConnection
             DBcon.Open()
@@ -155,6 +159,7 @@ Public Class ClassDatabase
             DBCmd.Dispose()
             DBcon.Close()
             Return Result
+            End Using
         Catch ex As Exception
             ClassLogger.Add("Fehler bei OracleExecute_Scalar: " & ex.Message, True)
             ClassLogger.Add("#SQL: " & cmdscalar, False)
@@ -164,7 +169,7 @@ Public Class ClassDatabase
 
     Public Shared Function OracleExecute_non_Query(ByVal ExecuteCMD As String, ByVal OracleConnection As String, Optional ByVal userInput As Boolean = False)
         Try
-            Dim DBcon As New OracleConnection
+            Using DBcon As New OracleConnection
             DBcon.ConnectionString = OracleConnection
             DBcon.Open()
             Dim DBCmd As OracleCommand
@@ -174,6 +179,7 @@ Public Class ClassDatabase
             DBCmd.Dispose()
             DBcon.Close()
             Return True
+            End Using
         Catch ex As Exception
             If userInput = True Then MsgBox("Error in OracleExecute_non_Query - Error-Message:" & vbNewLine & ex.Message & vbNewLine & "SQL-Command:" & vbNewLine & ExecuteCMD, MsgBoxStyle.Critical)
             ClassLogger.Add("Fehler bei OracleExecute_non_Query: " & ex.Message, True)
@@ -183,7 +189,7 @@ Public Class ClassDatabase
     End Function
     Public Shared Function Oracle_Return_Datatable(ByVal Select_anweisung As String, ByVal OracleConnection As String, Optional ByVal userInput As Boolean = False)
         Try
-            Dim DBcon As New OracleConnection
+            Using DBcon As New OracleConnection
             DBcon.ConnectionString = OracleConnection
             DBcon.Open()
             Dim DBCmd As OracleCommand
@@ -194,6 +200,7 @@ Public Class ClassDatabase
             Sqladapter.Fill(dt_SQL)
             DBcon.Close()
             Return dt_SQL
+            End Using
         Catch ex As Exception
             If userInput = True Then MsgBox("Error in Oracle Return Datatable - Error-Message:" & vbNewLine & ex.Message & vbNewLine & "SQL-Command:" & vbNewLine & Select_anweisung, MsgBoxStyle.Critical)
             ClassLogger.Add("Fehler bei Oracle_Return_Datatable: " & ex.Message, True)
