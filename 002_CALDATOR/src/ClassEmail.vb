@@ -49,9 +49,14 @@ Public Class ClassEmail
                 smtp.Port = 25
                 'Other ports could also work keep in mind
                 'This method will send the email to the address specified on the SmtpClient
-                smtp.Send(mymail)
-                ' Releases the attached log file, so the logger can write to it again.
-                mymail.Attachments.Dispose()
+                Try
+                    smtp.Send(mymail)
+                Finally
+                    ' Releases the attached log file, so the logger can write to it again (Mono's Dispose of the
+                    ' message leaves its attachments open).
+                    mymail.Attachments.Dispose()
+                    mymail.Dispose()
+                End Try
 
                 If test Then MsgBox("Die Test-Email wurde erfolgreich versendet!", MsgBoxStyle.Information, "Erfolgsmeldung:")
 
