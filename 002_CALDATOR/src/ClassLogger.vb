@@ -92,6 +92,11 @@ Public Class ClassLogger
                 End If
                 CloseFile()
             Catch ex As Exception
+                Try
+                    CloseFile()
+                Catch
+                End Try
+                StreamWriter = Nothing
                 ShowErrorMessage()
             End Try
         Else
@@ -111,6 +116,11 @@ Public Class ClassLogger
 
                 CloseFile()
             Catch exc As Exception
+                Try
+                    CloseFile()
+                Catch
+                End Try
+                StreamWriter = Nothing
                 ShowErrorMessage()
             End Try
         Else
@@ -147,8 +157,8 @@ Public Class ClassLogger
     ''' <returns>True wenn Logdatei offen, sonst False.</returns>
     Private Shared Function OpenFile(ByVal DateiSpeicherort As String, ByVal DateiPrefix As String) As Object
         Try
-            If Not DateiSpeicherort = Nothing And CheckIsLogWritable() Then
-                Dim logFilePath As String = logDateiname
+            If Not DateiSpeicherort = Nothing Then
+                Dim logFilePath As String = DateiSpeicherort & "\" & DateiPrefix & Date.Now.ToString("yyyy_MM_dd") & ".txt"
                 My.Computer.FileSystem.WriteAllText(logFilePath, String.Empty, True)
                 StreamWriter = New System.IO.StreamWriter(logFilePath, True, System.Text.Encoding.UTF8)
             End If
