@@ -6,8 +6,10 @@ Public Class frmAdminPasswort
         Try
             Me.TBPM_KONFIGURATIONTableAdapter.Connection.ConnectionString = MyConnectionString
             akt_pw = Me.TBPM_KONFIGURATIONTableAdapter.cmdGetAdminPW()
+            btnSetNew.Enabled = True
         Catch ex As Exception
             MsgBox("Fehler bei Form Load:" & vbNewLine & ex.Message, MsgBoxStyle.Critical)
+            btnSetNew.Enabled = False
         End Try
     End Sub
 
