@@ -18,6 +18,7 @@ Public Class frmConnection
             ' Both checkboxes sit at the same position (14,174). Hide both first, then show only
             ' the one that fits the chosen type.
             Chckwin_aut.Visible = False
+            Chckwin_aut.Checked = False
             chkOR_ohne_TNS.Visible = False
 
             Select Case cmbDbArt.SelectedItem
@@ -60,6 +61,9 @@ Public Class frmConnection
                     MsgBox("Bitte beachten Sie das Auswahllisten aktuell nur mit MS-SQl möglich sind", MsgBoxStyle.Information)
 
                 Case "ODBC"
+                    txtDatasource1.Visible = True
+                    txtUserId.Visible = True
+                    txtPassword.Visible = True
                     lblDataSource.Text = "DSN*:"
                     txtDatasource1.ReadOnly = False
                     txtDatasource1.BackColor = SystemColors.Window
@@ -73,6 +77,9 @@ Public Class frmConnection
                     MsgBox("Bitte beachten Sie das Auswahllisten aktuell nur mit MS-SQl möglich sind", MsgBoxStyle.Information)
 
                 Case "Ole (Access)"
+                    txtDatasource1.Visible = True
+                    txtUserId.Visible = True
+                    txtPassword.Visible = True
                     lblDataSource.Text = ".mdb Datei*:"
                     txtDatasource1.ReadOnly = True
                     txtDatasource1.BackColor = SystemColors.Info
@@ -119,6 +126,7 @@ Public Class frmConnection
                         ' outer Catch then reports it, so the success message appears only after a
                         ' real open.
                         con.Open()
+                        con.Close()
 
                         Me.Cursor = Cursors.Default
                         MsgBox("Die Verbindung wurde erfolgreich aufgebaut!", MsgBoxStyle.Information, "Erfolg:")
@@ -154,6 +162,7 @@ Public Class frmConnection
 
                             Dim con As OracleConnection = New OracleConnection(sqlStr)
                             con.Open()
+                            con.Close()
                             MsgBox("Die Verbindung wurde erfolgreich aufgebaut!", MsgBoxStyle.Information, "Erfolg:")
                         Catch ex As Exception
                             MsgBox(ex.Message & vbCrLf & vbCrLf & shownStr, MsgBoxStyle.Critical, "Fehler bei Verbindungsaufbau Oracle:")
