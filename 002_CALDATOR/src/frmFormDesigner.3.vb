@@ -287,7 +287,7 @@ Partial Public Class frmFormDesigner
             AddHandler DGV.MouseMove, AddressOf dgv_MouseMove
 
 
-            TBPM_PROFILE_CONTROLSTableAdapter.cmdInsertAnlage(CURRENT_ProfilGUID, DGV.Name, "DGV", dgvName, DGV.Location.X, DGV.Location.Y, Environment.UserName, 130, 150)
+            TBPM_PROFILE_CONTROLSTableAdapter.cmdInsertAnlage(CURRENT_ProfilGUID, DGV.Name, "DGV", dgvName, DGV.Location.X, DGV.Location.Y, Environment.UserName, 150, 130)
 
             CURRENT_CONTROL.Tag = GetLastID()
             Load_Control(0)
@@ -327,7 +327,7 @@ Partial Public Class frmFormDesigner
             AddHandler DGV.MouseUp, AddressOf MovableCtrl_MouseUp
             AddHandler DGV.MouseMove, AddressOf dgv_MouseMove
             AddHandler DGV.ColumnHeaderMouseClick, AddressOf table_ColumnHeaderMouseClick
-            TBPM_PROFILE_CONTROLSTableAdapter.cmdInsertAnlage(CURRENT_ProfilGUID, DGV.Name, "TABLE", tableName, DGV.Location.X, DGV.Location.Y, Environment.UserName, 130, 150)
+            TBPM_PROFILE_CONTROLSTableAdapter.cmdInsertAnlage(CURRENT_ProfilGUID, DGV.Name, "TABLE", tableName, DGV.Location.X, DGV.Location.Y, Environment.UserName, 150, 200)
             CURRENT_CONTROL.Tag = GetLastID()
             ' Column rows are keyed by the control ID, so they can only be written once the Tag
             ' holds it. Their names must match the grid's column names, because getColumnID finds
@@ -491,6 +491,7 @@ Partial Public Class frmFormDesigner
         CheckBoxAuswahlliste.Visible = True
         VALIDATIONCheckBox.Visible = True
         gbxControl.Visible = True
+        Load_Control(0)
         ' The choice-list box is ticked exactly when the choice-list text is not empty.
         If Not CHOICE_LISTTextBox.Text = "" Then
             CheckBoxAuswahlliste.Checked = True
@@ -499,7 +500,6 @@ Partial Public Class frmFormDesigner
         End If
         READ_ONLYCheckBox.Visible = True
         LOAD_IDX_VALUECheckBox.Visible = True
-        Load_Control(0)
     End Sub
     Public Sub OndtpClick(ByVal sender As Object, ByVal e As EventArgs)
         CURRENT_CONTROL = CType(sender, Control)
