@@ -242,6 +242,7 @@ Partial Public Class frmFormDesigner
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
         Save_Control()
     End Sub
+    Private _saveRetrying As Boolean = False
     Public Sub Save_Control()
         Try
             If Me.rbVektor.Checked = True Then
@@ -279,10 +280,12 @@ Partial Public Class frmFormDesigner
             End If
         Catch ex As Exception
             ' Decided by message text, so it depends on the language of the framework messages.
-            ' These two DataTable index errors retry the whole save, an open DataReader error
+            ' These two DataTable index errors retry the whole save once, an open DataReader error
             ' drops the save without a message, and anything else is shown.
-            If ex.Message.ToLower.Contains("interne datatable") Or ex.Message.ToLower.Contains("internal index is corrupted") Then
+            If (ex.Message.ToLower.Contains("interne datatable") Or ex.Message.ToLower.Contains("internal index is corrupted")) And Not _saveRetrying Then
+                _saveRetrying = True
                 Save_Control()
+                _saveRetrying = False
             ElseIf ex.Message.ToLower.Contains("geöffneter datareader") Or ex.Message.ToLower.Contains("open datareader") Then
                 Exit Sub
             Else
@@ -296,9 +299,9 @@ Partial Public Class frmFormDesigner
         ' The display-only entry forces read-only and turns off value loading and validation. Any
         ' other index turns both options back on but leaves their checked state alone.
         If Me.cmbIndex.Text = "DD PM-ONLY FOR DISPLAY" Then
+            Me.READ_ONLYCheckBox.Checked = True
             Me.LOAD_IDX_VALUECheckBox.Checked = False
             Me.LOAD_IDX_VALUECheckBox.Enabled = False
-            Me.READ_ONLYCheckBox.Checked = True
             ' Must come after READ_ONLY is set, because READ_ONLYCheckBox_CheckedChanged checks
             ' VALIDATION again when READ_ONLY changes to checked.
             Me.VALIDATIONCheckBox.Checked = False
@@ -388,8 +391,8 @@ Partial Public Class frmFormDesigner
             If iNewHeight > 21 Then
                 ' A single-line TextBox keeps its own height, so Multiline is switched on before
                 ' the Size change. Example: 20 + 5 = 25 > 21 makes it multiline.
-                Dim _txt As Windows.Forms.TextBox = CType(CURRENT_CONTROL, Windows.Forms.TextBox)
-                _txt.Multiline = True
+                Dim _txt As Windows.Forms.TextBox = TryCast(CURRENT_CONTROL, Windows.Forms.TextBox)
+                If _txt IsNot Nothing Then _txt.Multiline = True
             End If
             CURRENT_CONTROL.Size = New Size(CURRENT_CONTROL.Width, iNewHeight)
             HEIGHTTextBox.Text = iNewHeight
@@ -404,8 +407,8 @@ Partial Public Class frmFormDesigner
             ' Example: 26 - 5 = 21 < 22 returns it to single line. The same 21/22 boundary is used
             ' as in btnheight_plus_Click.
             If iNewHeight < 22 Then
-                Dim _txt As Windows.Forms.TextBox = CType(CURRENT_CONTROL, Windows.Forms.TextBox)
-                _txt.Multiline = False
+                Dim _txt As Windows.Forms.TextBox = TryCast(CURRENT_CONTROL, Windows.Forms.TextBox)
+                If _txt IsNot Nothing Then _txt.Multiline = False
             End If
             CURRENT_CONTROL.Size = New Size(CURRENT_CONTROL.Width, iNewHeight)
             HEIGHTTextBox.Text = iNewHeight
