@@ -122,6 +122,7 @@ Public Class frmKonfig
             Dim Reader As SqlDataReader = Command.ExecuteReader
 
             If Reader.HasRows Then
+                Me.cmbDatenbank.Items.Clear()
                 While Reader.Read()
                     Me.cmbDatenbank.Items.Add(Reader("Database_Name"))
                 End While
@@ -149,6 +150,7 @@ Public Class frmKonfig
             Dim Conn As New SqlConnection(strCon)
             Me.Cursor = Cursors.WaitCursor
             Conn.Open()
+            Conn.Close()
             Me.Cursor = Cursors.Default
 
             Dim antwort As MsgBoxResult
@@ -346,7 +348,7 @@ Public Class frmKonfig
         If constr <> "" And constr.Contains("Password") Then
             Dim sqlb As New System.Data.SqlClient.SqlConnectionStringBuilder
             sqlb.ConnectionString = MyConnectionString
-            constr = constr.Replace(sqlb.Password, "XXXXX")
+            If sqlb.Password <> "" Then constr = constr.Replace(sqlb.Password, "XXXXX")
         End If
         Me.txtActualConnection.Text = constr
     End Sub
