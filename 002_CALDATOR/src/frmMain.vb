@@ -248,7 +248,7 @@ Public Class frmMain
         Try
             frmKonfig.ShowDialog()
             Refresh_ConnectionString()
-            Load_Profil()
+            LoadProfile_PM()
             Check_Timer_Notification()
 
         Catch ex As Exception
