@@ -271,7 +271,7 @@ Partial Public Class frmProfileDesigner
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbtnDesigner_open.Click
         ' CInt throws on empty or non-numeric text. The designer is only opened for a stored
         ' profile with an ID above 0.
-        If CInt(Me.PROFILGUIDTextBox.Text) > 0 Then
+        If Me.PROFILGUIDTextBox.Text <> "" AndAlso CInt(Me.PROFILGUIDTextBox.Text) > 0 Then
             profile_guid = CInt(Me.PROFILGUIDTextBox.Text)
 
             CURRENT_ProfilGUID = CInt(Me.PROFILGUIDTextBox.Text)
@@ -370,14 +370,16 @@ Partial Public Class frmProfileDesigner
     Private Sub TBPM_USERDataGridView_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TBPM_USERDataGridView.MouseDown
         ' The button text doubles as the mode flag. Dragging users is only possible while user
         ' editing is not active.
-        If Not (Me.tsbtnworkUser.Text = "Bearbeitung aktiv") Then
+        If Not (Me.tsbtnworkUser.Text = "Bearbeitung aktiv") AndAlso Me.TBPM_USERDataGridView.CurrentRow IsNot Nothing Then
             Dim iRowIndex As Integer = Me.TBPM_USERDataGridView.CurrentRow.Index
             If Me.TBPM_USERDataGridView.Item(0, iRowIndex).Value IsNot Nothing Then
                 'Profil mit aufgezeichnet um die Profile-Daten zu aktualisieren
-                Dim iRowIndex1 As Integer = Me.TBPM_PROFILE_ZuordnungDataGridView.CurrentRow.Index
-                If Me.TBPM_PROFILE_ZuordnungDataGridView.Item(0, iRowIndex1).Value IsNot Nothing Then
-                    zuordnungsprofil = (Me.TBPM_PROFILE_ZuordnungDataGridView.Item(0, iRowIndex1).Value)
-                    FillProfile_User(zuordnungsprofil)
+                If Me.TBPM_PROFILE_ZuordnungDataGridView.CurrentRow IsNot Nothing Then
+                    Dim iRowIndex1 As Integer = Me.TBPM_PROFILE_ZuordnungDataGridView.CurrentRow.Index
+                    If Me.TBPM_PROFILE_ZuordnungDataGridView.Item(0, iRowIndex1).Value IsNot Nothing Then
+                        zuordnungsprofil = (Me.TBPM_PROFILE_ZuordnungDataGridView.Item(0, iRowIndex1).Value)
+                        FillProfile_User(zuordnungsprofil)
+                    End If
                 End If
                 ' The first cell's value is sent as text. The drop handler converts it with CInt,
                 ' so column 0 must hold the numeric user ID.
@@ -453,7 +455,11 @@ Partial Public Class frmProfileDesigner
     End Sub
 
     Private Sub btnSaveKonfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveKonfig.Click
-        Save_Konfiguration()
+        Try
+            Save_Konfiguration()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler beim Speichern der Konfiguration:")
+        End Try
     End Sub
 
     Private Sub TBPROFILE_USERDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TBPROFILE_USERDataGridView.CellContentClick
