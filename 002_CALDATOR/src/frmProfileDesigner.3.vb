@@ -215,9 +215,9 @@ Partial Public Class frmProfileDesigner
                     TBPM_PROFILE_FINAL_INDEXINGTableAdapter.CmdInsert_Copy(NEW_PROFIL_ID, Environment.UserName, PROFILGUIDTextBox.Text)
                     ' Execute_SQL shows its own error and returns False instead of throwing, so a
                     ' failure here does not reach the Catch below.
-                    Execute_SQL(SQL)
-
-                    MsgBox("Das Profil " & NAMETextBox.Text & " wurde erfolgreich kopiert!", MsgBoxStyle.Information, "Erfolgsmeldung")
+                    If Execute_SQL(SQL) = True Then
+                        MsgBox("Das Profil " & NAMETextBox.Text & " wurde erfolgreich kopiert!", MsgBoxStyle.Information, "Erfolgsmeldung")
+                    End If
                     Refresh_Profildaten()
                 End If
             Catch ex As Exception
@@ -234,12 +234,14 @@ Partial Public Class frmProfileDesigner
         ' with no declared type the result is an Object.
         Try
 
-            Dim cn As New SqlClient.SqlConnection(MyConnectionString)
-            Dim cm As New SqlClient.SqlCommand(SQL, cn)
-            cn.Open()
-            cm.ExecuteNonQuery()
-            cm.Dispose()
-            cn.Close()
+            Using cn As New SqlClient.SqlConnection(MyConnectionString)
+                Using cm As New SqlClient.SqlCommand(SQL, cn)
+                    cn.Open()
+                    cm.ExecuteNonQuery()
+                    cm.Dispose()
+                    cn.Close()
+                End Using
+            End Using
             Return True
         Catch ex As Exception
             MsgBox("Fehler in Execute_SQL: " & vbCrLf & ex.Message & vbCrLf & vbCrLf & _
