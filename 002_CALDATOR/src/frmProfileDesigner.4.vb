@@ -28,7 +28,6 @@ Partial Public Class frmProfileDesigner
                 Dim CURRENT_LOADING_TYPE = TBPM_PROFILE_FINAL_INDEXINGDataGridView.Item(2, CURRENT_ROW_INDEX).Value
                 If CURRENT_LOADING_TYPE = "SQL-Command" Then
                     Dim CURRENT_INDEX_OBJECT = TBPM_PROFILE_FINAL_INDEXINGDataGridView.Item(1, CURRENT_ROW_INDEX).Value
-                    TabControlFinalIndices.Enabled = True
                     TabControlFinalIndices.SelectedIndex = 1
                     cmbIndexe2.Text = CURRENT_INDEX_OBJECT
 
@@ -38,13 +37,14 @@ Partial Public Class frmProfileDesigner
                     cmbConnection.FindStringExact(ModuleRuntimeVariables.CURRENT_DT_SQL_CONFIG_TABLE.Rows(0).Item("CON_STRING"))
 
                     SQL_COMMANDTextBox.Text = ModuleRuntimeVariables.CURRENT_DT_SQL_CONFIG_TABLE.Rows(0).Item("SQL_COMMAND")
+                    TabControlFinalIndices.Enabled = True
                 End If
 
 
             End If
 
         Catch ex As Exception
-
+            MsgBox("Error loading the entry: " & ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
