@@ -23,7 +23,7 @@ Public Class frmSQL_Admin
                         'execute the statement!
                         Try
                             Me.Cursor = Cursors.WaitCursor
-                            Dim con As New SqlConnection(MyConnectionString)
+                            Using con As New SqlConnection(MyConnectionString)
                             Dim cmd As SqlCommand
 
                             con.Open()
@@ -31,6 +31,7 @@ Public Class frmSQL_Admin
                             cmd.ExecuteNonQuery()
                             MsgBox("Der SQL-Befehl wurde erfolgreich ausgeführt!", MsgBoxStyle.Information, "Erfolgsmeldung:")
                             con.Close()
+                            End Using
                         Catch ex As Exception
                             MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler bei Datenbank-Connect:")
                         End Try
