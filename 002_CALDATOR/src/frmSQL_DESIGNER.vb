@@ -37,10 +37,11 @@ Public Class frmSQL_DESIGNER
                 _windreamPM.Init()
             Catch ex As Exception
                 MsgBox("Fehler bei Initialisieren von windream: " & vbNewLine & ex.Message, MsgBoxStyle.Critical, "Achtung:")
+                _windreamPM = Nothing
             End Try
 
             cmbIndexe.Items.Clear()
-            Dim indices = _windreamPM.GetIndicesByObjecttype(CURRENT_OBJECTTYPE)
+            Dim indices = If(_windreamPM Is Nothing, Nothing, _windreamPM.GetIndicesByObjecttype(CURRENT_OBJECTTYPE))
             If Not indices Is Nothing Then
                 For Each strIndexName In indices
                     cmbIndexe.Items.Add(strIndexName)
@@ -177,6 +178,7 @@ Public Class frmSQL_DESIGNER
 
                     'OPEN CONNECTION
                     sqlconn = New SqlConnection(con)
+                    Try
                     sqlconn.Open()
 
                     'CREATE COMMAND
@@ -187,6 +189,9 @@ Public Class frmSQL_DESIGNER
                     sqlDataAdap.Fill(dSet)
 
                     ds = dSet
+                    Finally
+                        sqlconn.Dispose()
+                    End Try
 
                 ElseIf con.Contains("dsn=") Then
                     Dim sqlconn As Odbc.OdbcConnection
@@ -197,6 +202,7 @@ Public Class frmSQL_DESIGNER
 
                     'OPEN CONNECTION
                     sqlconn = New Odbc.OdbcConnection(con)
+                    Try
                     sqlconn.Open()
 
                     'CREATE COMMAND
@@ -207,8 +213,11 @@ Public Class frmSQL_DESIGNER
                     sqlDataAdap.Fill(dSet)
 
                     ds = dSet
+                    Finally
+                        sqlconn.Dispose()
+                    End Try
                 Else 'Oracle DataSource
-                    If LogErrorsOnly Then
+                    If LogErrorsOnly = False Then
                         ClassLogger.Add(" >> It's an Oracle-Connection (ExecuteWithConnection)", False)
                     End If
                     Dim sqlconn As Oracle.ManagedDataAccess.Client.OracleConnection
@@ -219,6 +228,7 @@ Public Class frmSQL_DESIGNER
 
                     'OPEN CONNECTION
                     sqlconn = New Oracle.ManagedDataAccess.Client.OracleConnection(con)
+                    Try
                     sqlconn.Open()
 
                     'CREATE COMMAND
@@ -229,6 +239,9 @@ Public Class frmSQL_DESIGNER
                     sqlDataAdap.Fill(dSet)
 
                     ds = dSet
+                    Finally
+                        sqlconn.Dispose()
+                    End Try
                 End If
             Else
                 MsgBox("Keine gültige ConnectionID", MsgBoxStyle.Exclamation)
