@@ -23,11 +23,12 @@ Public Class frmUserKonfig_AddUsers
     ''' </summary>
     Public Function GetActiveDirectoryGroups() As List(Of String)
         Dim AllActiveGroups As New List(Of String)
-        Dim pc As New PrincipalContext(ContextType.Domain)
-        Dim allGroups As New GroupPrincipal(pc)
-        Dim srch As New PrincipalSearcher(allGroups)
+        Using pc As New PrincipalContext(ContextType.Domain)
+        Using allGroups As New GroupPrincipal(pc)
+        Using srch As New PrincipalSearcher(allGroups)
+        Using results As PrincipalSearchResult(Of Principal) = srch.FindAll()
 
-        For Each group As Principal In srch.FindAll()
+        For Each group As Principal In results
 
             Dim list As List(Of UserPrincipal) = GetUsersForGroup(group.ToString())
 
@@ -36,6 +37,11 @@ Public Class frmUserKonfig_AddUsers
                 AllActiveGroups.Add(group.ToString())
             End If
         Next
+
+        End Using
+        End Using
+        End Using
+        End Using
 
         Return AllActiveGroups
     End Function

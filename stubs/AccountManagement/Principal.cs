@@ -2,7 +2,7 @@
 // what users and groups share. A principal is shown by its name.
 namespace System.DirectoryServices.AccountManagement
 {
-    public abstract class Principal
+    public abstract class Principal : IDisposable
     {
         internal Principal(PrincipalContext context, string name, string samAccountName)
         {
@@ -20,6 +20,11 @@ namespace System.DirectoryServices.AccountManagement
         public override string ToString()
         {
             return Name;
+        }
+
+        // Holds no handle.
+        public void Dispose()
+        {
         }
     }
 }

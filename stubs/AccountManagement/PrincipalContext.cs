@@ -8,7 +8,7 @@ using System.Xml.Linq;
 
 namespace System.DirectoryServices.AccountManagement
 {
-    public class PrincipalContext
+    public class PrincipalContext : IDisposable
     {
         internal const string FileVariable = "AD_DIRECTORY_FILE";
         internal const string DefaultFileName = "directory.xml";
@@ -56,6 +56,11 @@ namespace System.DirectoryServices.AccountManagement
         {
             return principals.FirstOrDefault(p => string.Equals(p.SamAccountName, identity, StringComparison.OrdinalIgnoreCase))
                 ?? principals.FirstOrDefault(p => string.Equals(p.Name, identity, StringComparison.OrdinalIgnoreCase));
+        }
+
+        // Holds no handle: the data file is read whole when the context is made.
+        public void Dispose()
+        {
         }
     }
 }

@@ -4,7 +4,7 @@ using System.Linq;
 
 namespace System.DirectoryServices.AccountManagement
 {
-    public class PrincipalSearcher
+    public class PrincipalSearcher : IDisposable
     {
         private readonly Principal queryFilter;
 
@@ -20,6 +20,11 @@ namespace System.DirectoryServices.AccountManagement
         public PrincipalSearchResult<Principal> FindAll()
         {
             return new PrincipalSearchResult<Principal>(queryFilter.Context.Principals.Where(p => p.GetType() == queryFilter.GetType()).ToList());
+        }
+
+        // Holds no handle.
+        public void Dispose()
+        {
         }
     }
 }
