@@ -364,7 +364,8 @@ Partial Public Class frmProfileDesigner
 
     Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.Click
         ' Column 0 of the grid holds the final-index id. CurrentRow is Nothing when the grid has
-        ' no row, and reading its Index then throws.
+        ' no row, and then there is nothing to delete.
+        If TBPM_PROFILE_FINAL_INDEXINGDataGridView.CurrentRow Is Nothing Then Exit Sub
         Dim currentrow As Integer = TBPM_PROFILE_FINAL_INDEXINGDataGridView.CurrentRow.Index
         Dim IndexID As Integer = CType(TBPM_PROFILE_FINAL_INDEXINGDataGridView(0, currentrow).Value, Integer)
         If IndexID > 0 Then
