@@ -339,7 +339,7 @@ Partial Public Class frmValidator
                             Dim strCurrentMethod As Object = resRow(2)
 
                             Dim strRow2 As String
-                            strRow2 = dgv.Rows(dgv.Rows.Count - 2).Cells(0).Value.ToString()
+                            strRow2 = dgv.Rows(e.RowIndex).Cells(0).Value.ToString()
                             strCurrentMethod = strCurrentMethod.ToString().Replace(dgv.Name, strRow2.Replace("'", "''"))
 
                             ' ermittle Resultat
