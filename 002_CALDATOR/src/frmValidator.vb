@@ -885,11 +885,11 @@ Partial Public Class frmValidator
                                             Exit For
                                         End If
                                         If PROFIL_LOGINDEX <> "" Then
-                                            ' The old value passed here is chkVektorValue, which
-                                            ' is assigned only in the "[%VKT" branch above. The
+                                            ' The old value passed here is chkOldValue, read
+                                            ' from the field above, as "True"/"False". The
                                             ' new value is "1"/"0" turned back into
                                             ' "True"/"False" by CBool.
-                                            CTRLidxName = CStr(Return_LOGString(CBool(chkValues(0)).ToString(), chkVektorValue, idx_name))
+                                            CTRLidxName = CStr(Return_LOGString(CBool(chkValues(0)).ToString(), chkOldValue.ToString(), idx_name))
                                             Indexiere_VektorfeldPM(CTRLidxName, CStr(PROFIL_LOGINDEX))
                                         End If
                                     End If
