@@ -40,6 +40,9 @@ Public Class FinalIndexTests
                 Assert.True(boxes.Shown("Index erfolgreich gelöscht!"))
                 Assert.Equal(0, Count("INDEXNAME = 'Titel'"))
                 Assert.Equal(1, Count("INDEXNAME = '[%VKTKunden'"))
+                form.ToolStripButton3.PerformClick()
+                form.ToolStripButton3.PerformClick() ' the list is empty: nothing to delete
+                Assert.Equal(0, Count("PROFIL_ID = 1"))
             Finally
                 CloseForm(form)
                 Execute("DELETE FROM TBPM_PROFILE_FINAL_INDEXING")

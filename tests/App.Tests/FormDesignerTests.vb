@@ -61,6 +61,7 @@ Public Class FormDesignerTests
                 form.cmbIndex.SelectedItem = "DD PM-ONLY FOR DISPLAY" ' saved at once, with "Read Only" ticked by the program
                 Assert.True(form.READ_ONLYCheckBox.Checked)
                 Assert.True(CBool(Column(name, "READ_ONLY")))
+                Assert.False(CBool(Column(name, "LOAD_IDX_VALUE"))) ' a display-only field loads no value
 
                 Move(form, txt, New Drawing.Point(260, 180))
                 Assert.Equal(260, CInt(Column(name, "X_LOC")))
@@ -105,7 +106,7 @@ Public Class FormDesignerTests
     End Sub
 
     <Fact>
-    Public Sub A_grid_moved_by_the_mouse_stays_selected_and_keeps_its_place()
+    Public Sub A_grid_moved_by_the_mouse_stays_selected_keeps_its_place_and_grows()
         Using boxes As New MessageBoxes()
             Dim form = Open()
             Try
@@ -115,6 +116,10 @@ Public Class FormDesignerTests
                 Assert.Equal(dgv.Name, form.NAMETextBox.Text)
                 Assert.Equal(320, CInt(Column(dgv.Name, "X_LOC")))
                 Assert.Equal(140, CInt(Column(dgv.Name, "Y_LOC")))
+                Assert.Equal(130, CInt(Column(dgv.Name, "WIDTH"))) ' stored as it is made: 130 wide, 150 high
+                form.TabControlEigenschaften.SelectedTab = form.TabPage2 ' "Format"
+                form.btnheight_plus.PerformClick()
+                Assert.Equal(155, CInt(Column(dgv.Name, "HEIGHT")))
             Finally
                 Execute("DELETE FROM TBPM_PROFILE_CONTROLS WHERE GUID > 4")
                 CloseForm(form)

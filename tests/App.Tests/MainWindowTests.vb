@@ -1,5 +1,5 @@
 ' The main window's other jobs: the first start without settings, the reminder balloon, restoring from the tray
-' icon, the about box and the licence dialog.
+' icon, the settings button, the about box and the licence dialog.
 Imports System.IO
 Imports System.Reflection
 
@@ -101,6 +101,29 @@ Public Class MainWindowTests
                 Assert.True(main.Visible)
             Finally
                 Global.My.MySettings.Default.Reset()
+                CloseForm(main)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_settings_button_opens_the_settings_and_then_lists_the_profiles_again()
+        Using boxes As New MessageBoxes()
+            Dim opened As New List(Of Form)
+            boxes.Forms = Sub(f)
+                              If (TypeOf f Is frmKonfig OrElse TypeOf f Is frmValidator) AndAlso f.Visible AndAlso Not opened.Contains(f) Then
+                                  opened.Add(f)
+                                  f.BeginInvoke(New Action(AddressOf f.Close))
+                              End If
+                          End Sub
+            Dim main = StartProgram()
+            Try
+                main.ListViewProfile.Items(0).Selected = True ' a profile chosen, not started
+                main.ToolStripButton1.PerformClick() ' "Grundeinstellungen", closed again at once
+                Assert.IsType(Of frmKonfig)(Assert.Single(opened))
+                Assert.False(boxes.Shown("keine weiteren Dateien"))
+                Assert.True(main.Visible)
+            Finally
                 CloseForm(main)
             End Try
         End Using

@@ -234,6 +234,22 @@ Public Class ValidatorTests
     End Sub
 
     <Fact>
+    Public Sub A_ticked_check_box_leaves_the_fields_old_value_in_the_log_index()
+        Execute("INSERT INTO TBPM_PROFILE_CONTROLS (PROFIL_ID, NAME, CTRL_TYPE, CTRL_TEXT, X_LOC, Y_LOC, ADDED_WHO, INDEX_NAME, TYP, VALIDATION, HEIGHT, WIDTH) " &
+                "VALUES (1, 'chk9', 'CHK', 'Erledigt', 200, 62, 'TEST', 'Erledigt', 'BOOLEAN', 0, 20, 120)")
+        cleanup.Add("DELETE FROM TBPM_PROFILE_CONTROLS WHERE NAME = 'chk9'")
+        Queue("LogCheck.pdf", "<value index=""Titel"">Titel</value><value index=""Kategorie"">Rechnung</value><value index=""Erledigt"">False</value>")
+        Using boxes As New MessageBoxes()
+            Dim form = Open()
+            Fill(form, "Titel", "", "Rechnung")
+            CType(Input(form, "chk9"), CheckBox).Checked = True
+            form.btnSave.PerformClick()
+            Assert.Equal({"True"}, Stored("LogCheck.pdf", "Erledigt"))
+            Assert.EndsWith(";" & Environment.UserName & ";Erledigt;False;True", Assert.Single(Stored("LogCheck.pdf", "PM-Log")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub An_input_marked_to_load_its_index_shows_the_documents_value()
         Execute("UPDATE TBPM_PROFILE_CONTROLS SET LOAD_IDX_VALUE = 1 WHERE NAME IN ('txt1', 'cmb1')")
         cleanup.Add("UPDATE TBPM_PROFILE_CONTROLS SET LOAD_IDX_VALUE = 0")
