@@ -483,7 +483,7 @@ Public Class ClassPMWindream
             If Not System.IO.File.Exists(WD_Search) Then
                 ClassLogger.Add(">> Windream Suche für Profil: '" & Profil & "' konnte nicht ausgeführt werden! Die Datei '" & WD_Search & "' existiert nicht!", False)
                 ' 48 is MsgBoxStyle.Exclamation.
-                MsgBox("Windream Suche für Profil: '" & Profil & "' konnte nicht ausgeführt werden!" & vbNewLine & "Die Datei '" & WD_Search & "' existiert nicht!", 48, "Achtung:")
+                MsgBox("Windream Suche für Profil: '" & Profil & "' konnte nicht ausgeführt werden!" & vbNewLine & "Die Datei '" & WD_Search & "' existiert nicht!", MsgBoxStyle.Exclamation, "Achtung:")
                 Return 0
             End If
             Dim documents As WMObjects = GetSearchDocuments(WD_Search)

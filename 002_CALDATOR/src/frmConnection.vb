@@ -312,8 +312,7 @@ Public Class frmConnection
             ' Ids of zero or below are skipped without any message.
             If GUID > 0 Then
                 Dim dres As MsgBoxResult = MsgBox("Wollen Sie die Connection wirklich löschen?", vbYesNo, "Bestätigung erforderlich:")
-                ' 6 is the value of MsgBoxResult.Yes.
-                If dres = 6 Then 'Ja
+                If dres = MsgBoxResult.Yes Then 'Ja
 
                     ' The delete hits the database at once, with no Save step.
                     TBPM_CONNECTIONTableAdapter.Delete(GUID)
