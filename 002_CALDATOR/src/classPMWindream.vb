@@ -482,7 +482,6 @@ Public Class ClassPMWindream
         Try
             If Not System.IO.File.Exists(WD_Search) Then
                 ClassLogger.Add(">> Windream Suche für Profil: '" & Profil & "' konnte nicht ausgeführt werden! Die Datei '" & WD_Search & "' existiert nicht!", False)
-                ' 48 is MsgBoxStyle.Exclamation.
                 MsgBox("Windream Suche für Profil: '" & Profil & "' konnte nicht ausgeführt werden!" & vbNewLine & "Die Datei '" & WD_Search & "' existiert nicht!", MsgBoxStyle.Exclamation, "Achtung:")
                 Return 0
             End If
