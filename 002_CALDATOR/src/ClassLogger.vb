@@ -96,7 +96,6 @@ Public Class ClassLogger
                     CloseFile()
                 Catch
                 End Try
-                StreamWriter = Nothing
                 ShowErrorMessage()
             End Try
         Else
@@ -120,7 +119,6 @@ Public Class ClassLogger
                     CloseFile()
                 Catch
                 End Try
-                StreamWriter = Nothing
                 ShowErrorMessage()
             End Try
         Else
@@ -173,11 +171,14 @@ Public Class ClassLogger
     ''' Schließt internes Logdateiobjekt, um es freizugeben.
     ''' </summary>
     Private Shared Sub CloseFile()
-        ' The writer is reset to Nothing, so the next OpenFile reports only a writer it created
-        ' itself.
+        ' The writer is reset to Nothing, also when closing it fails, so the next OpenFile reports
+        ' only a writer it created itself.
         If Not StreamWriter Is Nothing Then
-            StreamWriter.Close()
-            StreamWriter = Nothing
+            Try
+                StreamWriter.Close()
+            Finally
+                StreamWriter = Nothing
+            End Try
         End If
     End Sub
 
