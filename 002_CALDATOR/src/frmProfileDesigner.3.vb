@@ -238,8 +238,6 @@ Partial Public Class frmProfileDesigner
                 Using cm As New SqlClient.SqlCommand(SQL, cn)
                     cn.Open()
                     cm.ExecuteNonQuery()
-                    cm.Dispose()
-                    cn.Close()
                 End Using
             End Using
             Return True
