@@ -145,9 +145,9 @@ Public Class frmConnection
                                 shownStr = "Data Source=" & "(DESCRIPTION=" & "(ADDRESS_LIST=" & "(ADDRESS=" & "(PROTOCOL=TCP)" & "(HOST=" & txtDatasource1.Text & ")" & "(PORT=1521)))" & "(CONNECT_DATA=" & "(SERVER=DEDICATED)" & "(SERVICE_NAME=" & txtDatasource2.Text & ")));" & "User Id=" & txtUserId.Text & ";"
                                 sqlStr = shownStr & "Password=" & txtPassword.Text & ";"
                             Else
-                                ' On this path the second field is the data source name and the
-                                ' host field is not used.
-                                builder.DataSource = txtDatasource2.Text
+                                ' On this path the second field is hidden and cleared (chkOR_ohne_TNS), so
+                                ' the first field names the data source.
+                                builder.DataSource = txtDatasource1.Text
                                 builder.UserID = txtUserId.Text
                                 builder.Password = txtPassword.Text
                                 builder.PersistSecurityInfo = True

@@ -48,13 +48,15 @@ Public Class ConnectionTests
                 form.ToolStripButton1.PerformClick()
                 form.cmbDbArt.SelectedItem = "ORACLE"
                 Assert.True(boxes.Shown("Auswahllisten aktuell nur mit MS-SQl"))
-                form.txtDatasource2.Text = file ' with tnsnames the second field is the data source
+                form.chkOR_ohne_TNS.Checked = True
+                form.chkOR_ohne_TNS.Checked = False ' with tnsnames the second field is hidden and the first names the data source
+                form.txtDatasource1.Text = file
                 form.txtUserId.Text = "scott"
                 form.txtPassword.Text = "tiger"
                 form.btnCheck_Con.PerformClick()
                 Assert.True(boxes.Shown("Die Verbindung wurde erfolgreich aufgebaut!"))
 
-                form.txtDatasource2.Text = file & ".missing"
+                form.txtDatasource1.Text = file & ".missing"
                 form.btnCheck_Con.PerformClick()
                 Assert.True(boxes.Shown("Fehler bei Verbindungsaufbau Oracle:"))
                 Assert.False(boxes.Shown("tiger")) ' the message shows the connection without its password
