@@ -480,18 +480,6 @@ namespace BrabeVik
 		[return: MarshalAs(UnmanagedType.Interface)]
 		new WMObjectTypeField Item([In] int lIndex);
 
-		/// <summary>
-		/// Count takes DispId 1, which the base interface leaves unused, so it fills the gap
-		/// between Item (0) and ItemByPattern (2).
-		/// </summary>
-		[DispId(1)]
-		int Count
-		{
-			[MethodImpl(MethodImplOptions.InternalCall)]
-			[DispId(1)]
-			get;
-		}
-
 		[TypeLibFunc((short)1)]
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		[DispId(-4)]
@@ -502,6 +490,18 @@ namespace BrabeVik
 		[DispId(2)]
 		[return: MarshalAs(UnmanagedType.Interface)]
 		new WMObjectTypeField ItemByPattern([In][MarshalAs(UnmanagedType.BStr)] string szIndex);
+
+		/// <summary>
+		/// Count takes DispId 1, which the base interface leaves unused; as an added member its slot
+		/// follows the redeclared base members.
+		/// </summary>
+		[DispId(1)]
+		int Count
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(1)]
+			get;
+		}
 
 		/// <summary>
 		/// Returns a VARIANT rather than a typed collection, so callers must inspect the runtime
